@@ -13,7 +13,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.jalnerel.FormLogInOutSide
+            Me.MainForm = Global.jalnerel.MDIJALNEREL
         End Sub
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
