@@ -10,11 +10,11 @@ Public Class ClassSendMessage
 
         Dim countSuccess As Integer = 0
         Dim mireraBatchBll As New Mirera_BatchBLL
-        Dim batchTA As New moursedsTableAdapters.BatchesTableAdapter
+        Dim batchTA As New jalnerel.jalnereldsTableAdapters.BatchesTableAdapter
         Dim batchDT As New mourseds.BatchesDataTable
-        Dim brTA As New moursedsTableAdapters.BatchReceiversTableAdapter
+        Dim brTA As New jalnerel.jalnereldsTableAdapters.BatchReceiversTableAdapter
         Dim brDT As New mourseds.BatchReceiversDataTable
-        Dim drTA As New moursedsTableAdapters.DeliveryReportTableAdapter
+        Dim drTA As New jalnerel.jalnereldsTableAdapters.DeliveryReportTableAdapter
         Dim recList() As String
         Dim sendDtae As DateTime
         Dim Statuse As Integer
@@ -75,11 +75,11 @@ Public Class ClassSendMessage
         Dim countSuccess As Integer = 0
         Dim result As Integer
         Dim mireraBatchBll As New Mirera_BatchBLL
-        Dim batchTA As New moursedsTableAdapters.BatchesTableAdapter
+        Dim batchTA As New jalnerel.jalnereldsTableAdapters.BatchesTableAdapter
         Dim batchDT As New mourseds.BatchesDataTable
-        Dim brTA As New moursedsTableAdapters.BatchReceiversTableAdapter
+        Dim brTA As New jalnerel.jalnereldsTableAdapters.BatchReceiversTableAdapter
         Dim brDT As New mourseds.BatchReceiversDataTable
-        Dim drTA As New moursedsTableAdapters.DeliveryReportTableAdapter
+        Dim drTA As New jalnerel.jalnereldsTableAdapters.DeliveryReportTableAdapter
         Dim recList() As String
         Dim sendDtae As DateTime
         Dim Statuse As Integer
@@ -133,7 +133,7 @@ Public Class ClassSendMessage
         Dim batchDT As New mourseds.BatchesDataTable
         Dim result As Integer = 0
         batchDT = unretBachBll.getUnknownBtachStatus
-        Dim batchTA As New moursedsTableAdapters.DeliveryReportTableAdapter
+        Dim batchTA As New jalnerel.jalnereldsTableAdapters.DeliveryReportTableAdapter
 
 
         ''''''''''''''''''''' toro tedad pagham haie unkonwn ''''''''''''''''''''''''''
@@ -142,8 +142,8 @@ Public Class ClassSendMessage
             ' still checked.
             Try
                 result = jalnerelWS.GetBatchStatus("", batchTA.GetDataByBatchId(row.BatchID).Item(0).ServerBatchId)
-                ' Gateway status 24 sets status 1; any other value sets 2.
-                If result = 24 Then
+                ' The gateway answers True (held here as -1) for a batch it has sent: status 1; False sets 2.
+                If CBool(result) Then
                     unretBachBll.Update(1, row.BatchID)
                 Else
                     unretBachBll.Update(2, row.BatchID)

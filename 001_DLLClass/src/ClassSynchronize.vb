@@ -102,9 +102,9 @@ Public Class ClassSynchronize
         Try
             Dim sdata As New mourseds.DeletedContactGroupDataTable
             Dim mywebservice As New DLLClass.JalnerelWebReferences.Service
-            Dim daoDeletedGroup As New moursedsTableAdapters.DeletedGroupTableAdapter
-            Dim daoDeletedContact As New moursedsTableAdapters.DeletedcontactTableAdapter
-            Dim daoDeletedContactGroup As New moursedsTableAdapters.DeletedContactGroupTableAdapter
+            Dim daoDeletedGroup As New jalnerel.jalnereldsTableAdapters.DeletedGroupTableAdapter
+            Dim daoDeletedContact As New jalnerel.jalnereldsTableAdapters.DeletedcontactTableAdapter
+            Dim daoDeletedContactGroup As New jalnerel.jalnereldsTableAdapters.DeletedContactGroupTableAdapter
 
 
             If islocal = True Then
@@ -159,7 +159,7 @@ Public Class ClassSynchronize
             Dim conapp As New mirera_contact
             Dim groupapp As New mirera_group
             Dim grouptable As New mourseds.grouptableDataTable
-            Dim daoapp As New moursedsTableAdapters.MIRERA_ContactsTableAdapter
+            Dim daoapp As New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
             ' Contacts and groups without a server id are uploaded first, so the id lists
             ' fetched next can include them.
             daoapp.FillByServerIdEmpty(contapptable)

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 Imports DLLClass.moursedsTableAdapters
 ''' <summary>
 ''' This class syncs local contact, group and contact-group tables with the server sync tables. All
@@ -26,24 +26,27 @@ Public Class DBAddTables
     End Function
 
     Public Sub GetSetTables()
-        Dim myCommand As OleDbCommand
-        Dim myconMirera As New OleDbConnection
+        Dim myCommand As SqliteCommand
+        Dim myconMirera As New SqliteConnection
         myconMirera.ConnectionString = My.Settings.JalnerelConnectionString
         myconMirera.Open()
+        ' The schema file beside the program makes each table that is missing, with its seed rows.
+        myCommand = New SqliteCommand(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "jalnerel.sql")), myconMirera)
+        myCommand.ExecuteNonQuery()
         Try
             ' This fails when BatchStatus already exists. The empty Catch lets setup go on to the
             ' default rows.
-            myCommand = New OleDbCommand("create table BatchStatus (id Long,Type Char(255),nb Long)", myconMirera)
+            myCommand = New SqliteCommand("create table BatchStatus (id Long,Type Char(255),nb Long)", myconMirera)
             myCommand.ExecuteNonQuery()
         Catch ex As Exception
         End Try
         ' Each default row is inserted only if its type text is absent, so running this again adds
         ' no duplicates. Each row has its own Try, so one failure does not skip the others.
         Try
-            myCommand = New OleDbCommand("select  type from batchstatus where type ='sent'", myconMirera)
+            myCommand = New SqliteCommand("select  type from batchstatus where type ='sent'", myconMirera)
             Dim flag = myCommand.ExecuteScalar()
             If flag Is Nothing Then
-                myCommand = New OleDbCommand("insert into batchstatus values(1,'sent',1)", myconMirera)
+                myCommand = New SqliteCommand("insert into batchstatus values(1,'sent',1)", myconMirera)
                 myCommand.ExecuteNonQuery()
             End If
 
@@ -53,10 +56,10 @@ Public Class DBAddTables
         End Try
         Try
             ' The type is matched by exact text, including the spelling 'faild'.
-            myCommand = New OleDbCommand("select  type from batchstatus where type ='faild'", myconMirera)
+            myCommand = New SqliteCommand("select  type from batchstatus where type ='faild'", myconMirera)
             Dim flag = myCommand.ExecuteScalar()
             If flag Is Nothing Then
-                myCommand = New OleDbCommand("insert into batchstatus values(2,'faild',2)", myconMirera)
+                myCommand = New SqliteCommand("insert into batchstatus values(2,'faild',2)", myconMirera)
                 myCommand.ExecuteNonQuery()
             End If
 
@@ -65,10 +68,10 @@ Public Class DBAddTables
 
         End Try
         Try
-            myCommand = New OleDbCommand("select  type from batchstatus where type ='unknown'", myconMirera)
+            myCommand = New SqliteCommand("select  type from batchstatus where type ='unknown'", myconMirera)
             Dim flag = myCommand.ExecuteScalar()
             If flag Is Nothing Then
-                myCommand = New OleDbCommand("insert into batchstatus values(3,'unknown',3)", myconMirera)
+                myCommand = New SqliteCommand("insert into batchstatus values(3,'unknown',3)", myconMirera)
                 myCommand.ExecuteNonQuery()
             End If
 
@@ -82,15 +85,15 @@ Public Class DBAddTables
 
     Function UpdateServerid(ByVal str As String) As Boolean
         Try
-            Dim myCommand As OleDbCommand
-            Dim myconMirera As New OleDbConnection
+            Dim myCommand As SqliteCommand
+            Dim myconMirera As New SqliteConnection
             myconMirera.ConnectionString = My.Settings.JalnerelConnectionString
             myconMirera.Open()
 
             ' The argument is a comma list of server contact IDs. Any local contact whose ServerId
             ' is not in the list gets ServerId 0. Errors are swallowed, so failure shows up only
             ' as unchanged rows.
-            myCommand = New OleDbCommand("UPDATE   MIRERA_Contacts set ServerId = 0 WHERE (ServerId NOT IN (" & IdList(str) & "))", myconMirera)
+            myCommand = New SqliteCommand("UPDATE   MIRERA_Contacts set ServerId = 0 WHERE (ServerId NOT IN (" & IdList(str) & "))", myconMirera)
             myCommand.ExecuteNonQuery()
             myconMirera.Close()
         Catch ex As Exception
@@ -98,13 +101,13 @@ Public Class DBAddTables
     End Function
     Function UpdategroupServerid(ByVal str As String) As Boolean
         Try
-            Dim myCommand As OleDbCommand
-            Dim myconMirera As New OleDbConnection
+            Dim myCommand As SqliteCommand
+            Dim myconMirera As New SqliteConnection
             myconMirera.ConnectionString = My.Settings.JalnerelConnectionString
             myconMirera.Open()
 
-            ' This works the same way as UpdateServerid, but for groupname.
-            myCommand = New OleDbCommand("UPDATE   groupname set ServerId = 0 WHERE (ServerId NOT IN (" & IdList(str) & "))", myconMirera)
+            ' This works the same way as UpdateServerid, but for grouptable.
+            myCommand = New SqliteCommand("UPDATE   grouptable set ServerId = 0 WHERE (ServerId NOT IN (" & IdList(str) & "))", myconMirera)
             myCommand.ExecuteNonQuery()
             myconMirera.Close()
         Catch ex As Exception
@@ -112,15 +115,15 @@ Public Class DBAddTables
     End Function
     Function DeleteContactByServerId(ByVal str As String) As Boolean
         Try
-            Dim myCommand As OleDbCommand
-            Dim myconMirera As New OleDbConnection
+            Dim myCommand As SqliteCommand
+            Dim myconMirera As New SqliteConnection
             myconMirera.ConnectionString = My.Settings.JalnerelConnectionString
             myconMirera.Open()
 
             ' The serverid > 0 condition keeps rows with ServerId 0 or below, so local-only rows
             ' survive. Rows already set to 0 by UpdateServerid for the same list are also
             ' excluded, so running that method first leaves nothing for this delete.
-            myCommand = New OleDbCommand("delete from   MIRERA_Contacts  WHERE (ServerId NOT IN (" & IdList(str) & ")) and serverid >0", myconMirera)
+            myCommand = New SqliteCommand("delete from   MIRERA_Contacts  WHERE (ServerId NOT IN (" & IdList(str) & ")) and serverid >0", myconMirera)
             myCommand.ExecuteNonQuery()
             myconMirera.Close()
         Catch ex As Exception
@@ -128,12 +131,12 @@ Public Class DBAddTables
     End Function
     Function DeleteGroupByServerId(ByVal str As String) As Boolean
         Try
-            Dim myCommand As OleDbCommand
-            Dim myconMirera As New OleDbConnection
+            Dim myCommand As SqliteCommand
+            Dim myconMirera As New SqliteConnection
             myconMirera.ConnectionString = My.Settings.JalnerelConnectionString
             myconMirera.Open()
 
-            myCommand = New OleDbCommand("delete from   Groupname  WHERE (ServerId NOT IN (" & IdList(str) & ")) and serverid >0", myconMirera)
+            myCommand = New SqliteCommand("delete from   grouptable  WHERE (ServerId NOT IN (" & IdList(str) & ")) and serverid >0", myconMirera)
             myCommand.ExecuteNonQuery()
             myconMirera.Close()
         Catch ex As Exception
@@ -167,13 +170,13 @@ Public Class DBAddTables
     ''' </summary>
     Function UpdateAppMaster() As Boolean
         Try
-            Dim myconMirera As New OleDbConnection
+            Dim myconMirera As New SqliteConnection
             myconMirera.ConnectionString = My.Settings.JalnerelConnectionString
             myconMirera.Open()
             Dim mourcontact As New mirera_contact
             Dim getcontact As New mourseds.MIRERA_ContactsDataTable
             getcontact = mourcontact.GetDataServeridNotEmpty
-            Dim myCommand As OleDbCommand
+            Dim myCommand As SqliteCommand
             Dim updatestring As String = String.Empty
 
             For Each rowcontact As mourseds.MIRERA_ContactsRow In getcontact.Rows
@@ -231,7 +234,7 @@ Public Class DBAddTables
 
 
                 ' The serverid value is placed unquoted, so it must be numeric.
-                myCommand = New OleDbCommand("update servercontactsync " & updatestring & " where servercontactid=" & rowcontact("serverid"), myconMirera)
+                myCommand = New SqliteCommand("update servercontactsync " & updatestring & " where servercontactid=" & rowcontact("serverid"), myconMirera)
                 myCommand.ExecuteNonQuery()
 
             Next
@@ -245,7 +248,7 @@ Public Class DBAddTables
                     updatestring = " contactgroupname ='" & SqlText(rowgroup.groupname.Trim) & "'"
                 End If
 
-                myCommand = New OleDbCommand(" update servercontactgroupsync set " & updatestring & " where servercontactgroupid=" & rowgroup("serverid"), myconMirera)
+                myCommand = New SqliteCommand(" update servercontactgroupsync set " & updatestring & " where servercontactgroupid=" & rowgroup("serverid"), myconMirera)
                 myCommand.ExecuteNonQuery()
             Next
         Catch ex As Exception
@@ -257,7 +260,7 @@ Public Class DBAddTables
     ''' </summary>
     Function UpdateServerMaster() As Boolean
         Try
-            Dim myconMirera As New OleDbConnection
+            Dim myconMirera As New SqliteConnection
             myconMirera.ConnectionString = My.Settings.JalnerelConnectionString
             myconMirera.Open()
             Dim servercontact As New Mirera_ServerContactsSynBLL
@@ -265,7 +268,7 @@ Public Class DBAddTables
             dataservcercontact = servercontact.GetDataExistInContacts
 
             Dim updatemourcontacts As String = String.Empty
-            Dim myCommand As OleDbCommand
+            Dim myCommand As SqliteCommand
 
             For Each rowserver As mourseds.ServerContactSyncRow In dataservcercontact.Rows
 
@@ -296,7 +299,7 @@ Public Class DBAddTables
                 End If
 
                 If rowserver.ContactJobTitle <> Nothing And rowserver.ContactJobTitle.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactJobTitle=" & (Not CLng(rowserver.ContactJobTitle.Trim & ""))
+                    updatemourcontacts = updatemourcontacts & " , ContactJobTitle=" & CLng(rowserver.ContactJobTitle.Trim & "")
                 End If
 
                 If rowserver.ContactPhone <> Nothing And rowserver.ContactPhone.ToString.Trim <> "" Then
@@ -344,7 +347,7 @@ Public Class DBAddTables
                 updatemourcontacts = updatemourcontacts & " ,contactmobile='" & SqlText(rowserver.CountryCallingCode.Trim) & "-" & SqlText(rowserver.ContactMobile.Trim.Substring(rowserver.CountryCallingCode.Trim.Length)) & "'"
 
 
-                myCommand = New OleDbCommand("update Mirera_contacts " & updatemourcontacts & " where serverid=" & rowserver.Servercontactid, myconMirera)
+                myCommand = New SqliteCommand("update Mirera_contacts " & updatemourcontacts & " where serverid=" & rowserver.Servercontactid, myconMirera)
                 myCommand.ExecuteNonQuery()
             Next
 
@@ -360,7 +363,7 @@ Public Class DBAddTables
                 End If
 
                 ' The leading space of the groupname fragment separates it from "set".
-                myCommand = New OleDbCommand("update grouptable set" & updatemourcontacts & " where serverid=" & roeserver.ServerContactGroupID, myconMirera)
+                myCommand = New SqliteCommand("update grouptable set" & updatemourcontacts & " where serverid=" & roeserver.ServerContactGroupID, myconMirera)
                 myCommand.ExecuteNonQuery()
             Next
 
@@ -409,7 +412,7 @@ Public Class DBAddTables
                     ' This pads single-digit parts of the birthday text. For example, "12/5/2020"
                     ' becomes "12/05/2020", and "1/5/2020" becomes "01/05/2020".
                     If nONEXSist.Length = 9 Then
-                        If nONEXSist(0) = "0" Then
+                        If nONEXSist(1) = "/" Then
                             nONEXSist = "0" & nONEXSist
                         Else
                             nONEXSist = nONEXSist.Substring(0, 3) & "0" & nONEXSist.Substring(3)
@@ -457,8 +460,8 @@ Public Class DBAddTables
     ''' This copies the contact's and the group's server IDs onto each local contact-group link.
     ''' </summary>
     Function PrepareContactGroup() As DataTable
-        Dim getContactGroup As New DLLClass.moursedsTableAdapters.contactgroup1TableAdapter
-        Dim dtcontact As New DLLClass.moursedsTableAdapters.MIRERA_ContactsTableAdapter
+        Dim getContactGroup As New jalnerel.jalnereldsTableAdapters.contactgroup1TableAdapter
+        Dim dtcontact As New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
         Dim dtcontactview As New mourseds.MIRERA_ContactsDataTable
         Dim dtgroup As New mirera_group
         Dim dtgrouview As New mourseds.grouptableDataTable
@@ -477,13 +480,13 @@ Public Class DBAddTables
     ''' </summary>
     Function DeleteContactGroupIfMasterServer() As Boolean
         Dim collServerContactgroupCOntact As New mourseds.ServerContactGroupContactSyncDataTable
-        Dim adpServerContactgroupCOntac As New moursedsTableAdapters.ServerContactGroupContactSyncTableAdapter
+        Dim adpServerContactgroupCOntac As New jalnerel.jalnereldsTableAdapters.ServerContactGroupContactSyncTableAdapter
         Dim collcontactgroup As New mourseds.contactgroup1DataTable
-        Dim adpcontaCGROUP As New moursedsTableAdapters.contactgroup1TableAdapter
+        Dim adpcontaCGROUP As New jalnerel.jalnereldsTableAdapters.contactgroup1TableAdapter
         Dim collcontact As New mourseds.MIRERA_ContactsDataTable
-        Dim adpcontac As New moursedsTableAdapters.MIRERA_ContactsTableAdapter
+        Dim adpcontac As New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
         Dim coolgroup As New mourseds.grouptableDataTable
-        Dim admgroup As New moursedsTableAdapters.grouptableTableAdapter
+        Dim admgroup As New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
         collcontactgroup = adpcontaCGROUP.GetData
         For Each rowContactgroup As mourseds.contactgroup1Row In collcontactgroup.Rows
 
@@ -500,14 +503,14 @@ Public Class DBAddTables
     ''' </summary>
     Function UpdateContactGroup() As Boolean
         Dim collServerContactgroupCOntact As New mourseds.ServerContactGroupContactSyncDataTable
-        Dim adpServerContactgroupCOntac As New moursedsTableAdapters.ServerContactGroupContactSyncTableAdapter
+        Dim adpServerContactgroupCOntac As New jalnerel.jalnereldsTableAdapters.ServerContactGroupContactSyncTableAdapter
         collServerContactgroupCOntact = adpServerContactgroupCOntac.GetData
         Dim collcontactgroup As New mourseds.contactgroup1DataTable
-        Dim adpcontaCGROUP As New moursedsTableAdapters.contactgroup1TableAdapter
+        Dim adpcontaCGROUP As New jalnerel.jalnereldsTableAdapters.contactgroup1TableAdapter
         Dim collcontact As New mourseds.MIRERA_ContactsDataTable
-        Dim adpcontac As New moursedsTableAdapters.MIRERA_ContactsTableAdapter
+        Dim adpcontac As New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
         Dim coolgroup As New mourseds.grouptableDataTable
-        Dim admgroup As New moursedsTableAdapters.grouptableTableAdapter
+        Dim admgroup As New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
         For Each rowservercontactgroup As mourseds.ServerContactGroupContactSyncRow In collServerContactgroupCOntact.Rows
             ' If a local link already exists, it takes the server link ID. Otherwise a new local
             ' link is inserted using the local IDs found through the server IDs.

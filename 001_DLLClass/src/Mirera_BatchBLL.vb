@@ -10,7 +10,7 @@ Public Class Mirera_BatchBLL
 
 #Region " Properties "
 
-    Dim _adapter As moursedsTableAdapters.BatchesTableAdapter
+    Dim _adapter As jalnerel.jalnereldsTableAdapters.BatchesTableAdapter
 
     ''' <summary>
     ''' Data insertion , deletion and updating will be handled by this propert
@@ -18,10 +18,10 @@ Public Class Mirera_BatchBLL
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public ReadOnly Property Adapter() As moursedsTableAdapters.BatchesTableAdapter
+    Public ReadOnly Property Adapter() As jalnerel.jalnereldsTableAdapters.BatchesTableAdapter
         Get
             If _adapter Is Nothing Then
-                Return New moursedsTableAdapters.BatchesTableAdapter
+                Return New jalnerel.jalnereldsTableAdapters.BatchesTableAdapter
             Else
                 Return _adapter
             End If

@@ -45,7 +45,7 @@ Public Class Mirera_ServerContactsSynBLL
                     ' becomes "03/05/1990" and "12/5/1990" becomes "12/05/1990".
                     If (stringdate.Length = 9) Then
 
-                        If (stringdate(0) = "0") Then
+                        If (stringdate(1) = "/") Then
                             stringdate = "0" + stringdate
                         Else
                             stringdate = stringdate.Substring(0, 3) + "0" + stringdate.Substring(3)

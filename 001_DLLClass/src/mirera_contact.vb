@@ -5,15 +5,15 @@ Imports DLLClass.moursedsTableAdapters
 ''' Thin wrapper over the contacts table adapter, where each method forwards to one adapter query.
 ''' </summary>
 Public Class mirera_contact
-    Dim _adapter As moursedsTableAdapters.MIRERA_ContactsTableAdapter
+    Dim _adapter As jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
     ''' <summary>
     ''' _adapter stays Nothing, so each property read creates a new adapter and no adapter is shared
     ''' between calls.
     ''' </summary>
-    Public ReadOnly Property Adapter() As moursedsTableAdapters.MIRERA_ContactsTableAdapter
+    Public ReadOnly Property Adapter() As jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
         Get
             If _adapter Is Nothing Then
-                Return New moursedsTableAdapters.MIRERA_ContactsTableAdapter
+                Return New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
             Else
                 Return _adapter
             End If

@@ -5,11 +5,11 @@ Imports DLLClass.moursedsTableAdapters
 ''' </summary>
 Public Class mirera_contactgroup
 
-    Dim _adapter As moursedsTableAdapters.contactgroupTableAdapter
-    Public ReadOnly Property Adapter() As moursedsTableAdapters.contactgroupTableAdapter
+    Dim _adapter As jalnerel.jalnereldsTableAdapters.contactgroupTableAdapter
+    Public ReadOnly Property Adapter() As jalnerel.jalnereldsTableAdapters.contactgroupTableAdapter
         Get
             If _adapter Is Nothing Then
-                Return New moursedsTableAdapters.contactgroupTableAdapter
+                Return New jalnerel.jalnereldsTableAdapters.contactgroupTableAdapter
             Else
                 Return _adapter
             End If

@@ -1,12 +1,12 @@
 Public Class mirera_country
-    Dim _adapter As moursedsTableAdapters.countrytableTableAdapter
+    Dim _adapter As jalnerel.jalnereldsTableAdapters.countrytableTableAdapter
     ''' <summary>
     ''' _adapter is never assigned, so every read of this property builds a new table adapter.
     ''' </summary>
-    Public ReadOnly Property Adapter() As moursedsTableAdapters.countrytableTableAdapter
+    Public ReadOnly Property Adapter() As jalnerel.jalnereldsTableAdapters.countrytableTableAdapter
         Get
             If _adapter Is Nothing Then
-                Return New moursedsTableAdapters.countrytableTableAdapter
+                Return New jalnerel.jalnereldsTableAdapters.countrytableTableAdapter
             Else
                 Return _adapter
             End If

@@ -6,17 +6,17 @@ Imports DLLClass.moursedsTableAdapters
 ''' integers.
 ''' </summary>
 Public Class mirera_group
-    Dim _adapter As moursedsTableAdapters.grouptableTableAdapter
+    Dim _adapter As jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
 
     ''' <summary>
     ''' _adapter is never assigned, so every call gets a new adapter.
     ''' </summary>
-    Public ReadOnly Property Adapter() As moursedsTableAdapters.grouptableTableAdapter
+    Public ReadOnly Property Adapter() As jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
 
         Get
             If _adapter Is Nothing Then
 
-                Return New moursedsTableAdapters.grouptableTableAdapter
+                Return New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
 
             Else
 

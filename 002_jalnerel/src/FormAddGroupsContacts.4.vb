@@ -5,15 +5,6 @@ Imports jalnerel.jalnerelds
 Partial Public Class FormAddGroupsContacts
     Inherits System.Windows.Forms.Form
 
-#Region "Define Property"
-    ' For Publishing Excel File Name to other Form
-    Public Property SetGetExcelFileName
-    ' For Publishing Group Id to other Form
-    Public Property SetGroupid
-    'For Publishing ContactID to other Form
-    Public Property SetContactid
-#End Region
-
     Private Sub ButtonDeleteContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteContact.Click
         Try
             If DGVAllContacts.SelectedCells Is Nothing OrElse DGVAllContacts.SelectedCells.Count = 0 Then

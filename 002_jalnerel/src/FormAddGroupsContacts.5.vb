@@ -120,5 +120,4 @@ Partial Public Class FormAddGroupsContacts
     End Sub
 
     Private Delegate Sub DEl()
-    Private Delegate Sub del1(FileName As String)
 End Class

@@ -367,9 +367,9 @@ Public Class FormCustomMessage
         ' When the user status is false, this opens the login form and closes this screen.
         ' Otherwise it appends the sender IDs to the list.
         If MDIJALNEREL.GETSETUserStatus = False Then
-            FormLogInNew.MdiParent = MDIJALNEREL
-            FormLogInNew.Show()
-            FormLogInNew.BringToFront()
+            Formlogin.MdiParent = MDIJALNEREL
+            Formlogin.Show()
+            Formlogin.BringToFront()
             Me.Close()
         Else
             Dim str As String() = MDIJALNEREL.setsenderid

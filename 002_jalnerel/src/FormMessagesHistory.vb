@@ -150,7 +150,7 @@ Public Class FormMessagesHistory
         Try
 
             Dim adapterDR As New jalnereldsTableAdapters.DeliveryReportTableAdapter
-            Dim apiJalnerelWS As New JalnerelWebServices.Service
+            Dim apiJalnerelWS As New DLLClass.JalnerelWebReferences.Service
             Dim DRTable As New jalnerelds.DeliveryReportDataTable
             Dim BatchidTB3 As New jalnereldsTableAdapters.DeliveryReportForBatchidTableAdapter
             Dim BatchidTable3 As New jalnerelds.DeliveryReportForBatchidDataTable
@@ -210,7 +210,7 @@ Public Class FormMessagesHistory
     End Sub
 
     Private Sub ButtonRefreshBtach_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRefreshBtach.Click
-        Dim ws As New JalnerelWebServices.Service
+        Dim ws As New DLLClass.JalnerelWebReferences.Service
         ' Unknown batches are verified only while the session is alive. The grid then reloads to
         ' show their new state.
         If Not ws.isAlive(MDIJALNEREL.SetSessionLogIN) Then

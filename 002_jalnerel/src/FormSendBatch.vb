@@ -4,7 +4,7 @@ Public Class FormSendBatch
 
     Dim receiverNumbers As Int32 = 0
     Dim SetSessionLogIN As String = Nothing
-    Dim jalnerelWS As New Jalnerel.JalnerelWebServices.Service
+    Dim jalnerelWS As New DLLClass.JalnerelWebReferences.Service
     Dim BatchId As Int32 = 0
 
     ''' <summary>
@@ -83,9 +83,9 @@ Public Class FormSendBatch
         ' Without a login, the login form is opened and this form closes.
         If MDIJALNEREL.GETSETUserStatus = False Then
             MessageBox.Show("log in to send", "Jalnerel.com")
-            FormLogInNew.MdiParent = MDIJALNEREL
-            FormLogInNew.Show()
-            FormLogInNew.BringToFront()
+            Formlogin.MdiParent = MDIJALNEREL
+            Formlogin.Show()
+            Formlogin.BringToFront()
             Me.Close()
             Exit Sub
         End If
@@ -124,9 +124,9 @@ Public Class FormSendBatch
     Public Sub SendALLMessages()
         If MDIJALNEREL.GETSETUserStatus = False Then
             MessageBox.Show("log in to send", "Jalnerel.com")
-            FormLogInNew.MdiParent = MDIJALNEREL
-            FormLogInNew.Show()
-            FormLogInNew.BringToFront()
+            Formlogin.MdiParent = MDIJALNEREL
+            Formlogin.Show()
+            Formlogin.BringToFront()
             Me.Close()
             Exit Sub
         End If

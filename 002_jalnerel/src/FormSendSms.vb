@@ -548,7 +548,6 @@ Public Class FormSendSms
             InsertBatches(batchid)
             ' Back to -1 so the next send creates a new message instead of reusing this one.
             SetGetMessageID() = -1
-            Dim myrealod As New ReloadFroms
             ' The batch is sent right away only when the send timer flag is on; otherwise this
             ' method only stores it.
             If (MDIJALNEREL.GetSetSendTimer() = True) Then
@@ -853,9 +852,9 @@ Public Class FormSendSms
         ' When logged out, this opens the login form and closes this one.
         If (MDIJALNEREL.GETSETUserStatus = False) Then
 
-            FormLogInNew.MdiParent = MDIJALNEREL
-            FormLogInNew.Show()
-            FormLogInNew.BringToFront()
+            Formlogin.MdiParent = MDIJALNEREL
+            Formlogin.Show()
+            Formlogin.BringToFront()
             Me.Close()
             Exit Sub
         End If

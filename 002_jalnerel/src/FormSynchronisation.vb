@@ -5,7 +5,7 @@ Imports DLLClass
 ''' either side chosen to win.
 ''' </summary>
 Public Class FormSynchronisation
-    Private jalnerelWs As jalnerel.JalnerelWebServices.Service = New jalnerel.JalnerelWebServices.Service
+    Private jalnerelWs As DLLClass.JalnerelWebReferences.Service = New DLLClass.JalnerelWebReferences.Service
 
     ''' <summary>
     ''' Must match the signature of ClassSynchronize.SynWithServer so BeginInvoke can run it on a
@@ -21,7 +21,7 @@ Public Class FormSynchronisation
             ElseIf jalnerelWs.isAlive(MDIJALNEREL.SetSessionLogIN) = True Then
                 Dim q As Net.WebClient = New Net.WebClient
                 Dim dateDebut As DateTime = DateTime.Now
-                Dim dataT As Byte() = q.DownloadData("http://webservice.example/service.asmx")
+                Dim dataT As Byte() = q.DownloadData(jalnerelWs.Url)
                 Dim dateFin As DateTime = DateTime.Now
                 Dim DebitBp As Decimal
                 ' Bits divided by seconds, then by 1000, gives kbps; for example, 50,000 bytes in

@@ -21,11 +21,11 @@ Public Class FormTransferBalance
             ElseIf result = -4 Then
                 MessageBox.Show("Transfer is only permited for default group", "Jalnerel.com")
             Else
-                Dim service As New JalnerelWebServices.Service
+                Dim service As New DLLClass.JalnerelWebReferences.Service
                 ' The balance is refreshed only while the session is alive; otherwise SetBalance
                 ' keeps its old value.
                 If service.isAlive(MDIJALNEREL.SetSessionLogIN) Then
-                    Dim serviceSend As New JalnerelWebServices.Service
+                    Dim serviceSend As New DLLClass.JalnerelWebReferences.Service
                     MDIJALNEREL.SetBalance = CType(serviceSend.getBalance(MDIJALNEREL.SetSessionLogIN), Integer)
                 End If
                 MessageBox.Show("Transfer Succefully", "Jalnerel.Com")

@@ -4,7 +4,7 @@ Public Class Formlogin
     Public Shared ReturnUserLogin() As String 'to get the user credit
     Public Shared sessionid As String 'to get the sessionid of the user
 
-    Public newlogin As New JalnerelWebServices.Service
+    Public newlogin As New DLLClass.JalnerelWebReferences.Service
 
 
 #Region "Form LOADER"
@@ -28,7 +28,7 @@ Public Class Formlogin
 
         Try
 
-            If Buttonlogin.Text = "Connect" Then
+            If Buttonlogin.Text = "Connect" Or Buttonlogin.Text = "Log In" Then
 
                 ReturnUserLogin = newlogin.LogInV(TextBoxusername.Text, TextBoxPassword.Text, "2.1.2.2")
 

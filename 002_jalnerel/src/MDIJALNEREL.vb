@@ -111,8 +111,18 @@ Public Class MDIJALNEREL
         ToolStripStatusOutbox.Text = statusTexts(3)
     End Sub
 
+    ''' <summary>Shows how many batches wait in the outbox (BatchStatus 0).</summary>
+    Public Shared Sub SetOutboxCount()
+        Dim batches As New jalnereldsTableAdapters.BatchesTableAdapter
+        ShowStatus(3, "Outbox: " & batches.GetDataByPending().Count)
+    End Sub
+
     Private Sub MDIJALNEREL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The first start makes the database beside the program.
+        Dim tables As New DLLClass.DBAddTables
+        tables.GetSetTables()
         shownWindow = Me
+        SetOutboxCount()
         ShowStatusTexts()
     End Sub
 
@@ -124,6 +134,63 @@ Public Class MDIJALNEREL
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         OpenChild(Formaboutus)
+    End Sub
+
+    Private Sub LogInToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogInToolStripMenuItem.Click, ToolStripButtonLogIn.Click
+        OpenChild(Formlogin)
+    End Sub
+
+    Private Sub NewSmsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewSmsToolStripMenuItem.Click, ToolStripButtonNewSms.Click
+        OpenChild(FormSendSms)
+    End Sub
+
+    Private Sub CustomMessageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustomMessageToolStripMenuItem.Click
+        OpenChild(FormCustomMessage)
+    End Sub
+
+    Private Sub SavedMessagesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SavedMessagesToolStripMenuItem.Click
+        OpenChild(viewallmessage)
+    End Sub
+
+    Private Sub OutboxToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OutboxToolStripMenuItem.Click, ToolStripButtonOutbox.Click
+        OpenChild(FormOutbox)
+    End Sub
+
+    Private Sub HistoryToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HistoryToolStripMenuItem.Click, ToolStripButtonHistory.Click
+        OpenChild(FormMessagesHistory)
+    End Sub
+
+    Private Sub DeliveryReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeliveryReportToolStripMenuItem.Click
+        OpenChild(FormDeliveryReport)
+    End Sub
+
+    Private Sub GroupsContactsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupsContactsToolStripMenuItem.Click, ToolStripButtonPhoneBook.Click
+        OpenChild(FormAddGroupsContacts)
+    End Sub
+
+    Private Sub SynchroniseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SynchroniseToolStripMenuItem.Click
+        OpenChild(FormSynchronisation)
+    End Sub
+
+    Private Sub TransferBalanceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TransferBalanceToolStripMenuItem.Click
+        OpenChild(FormTransferBalance)
+    End Sub
+
+    ''' <summary>Sends every pending batch without showing the send window (after login and after custom messages).</summary>
+    Public Sub SendAuto()
+        FormSendBatch.SendAuto()
+    End Sub
+
+    ''' <summary>Shows the modal send window for every pending batch; it answers Cancel (2) when it closes itself.</summary>
+    Public Function SendAutoReturn() As DialogResult
+        FormSendBatch.batchidtosend = -1
+        Return FormSendBatch.ShowDialog()
+    End Function
+
+    ''' <summary>Shows the modal send window for the one batch just stored.</summary>
+    Public Sub SendByBatchId(ByVal batchid As Integer)
+        FormSendBatch.batchidtosend = batchid
+        FormSendBatch.ShowDialog()
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click

@@ -80,7 +80,7 @@ Namespace JalnerelWebReferences
         
         Public Sub New()
             MyBase.New
-            Me.Url = "http://desktopwebservice.jalnerel.com/jalnerelws.asmx"
+            Me.Url = Global.DLLClass.My.MySettings.Default.DLLClass_JalnerelWebReferences_Service
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 Me.useDefaultCredentialsSetExplicitly = false

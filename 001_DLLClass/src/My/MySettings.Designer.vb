@@ -56,8 +56,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\jalnerel.mdb;Persist Sec"& _ 
-            "urity Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/jalnerel.db"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property JalnerelConnectionString() As String
             Get
@@ -65,4 +64,17 @@ Namespace My
             End Get
         End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.DLLClass.My.MySettings
+            Get
+                Return Global.DLLClass.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

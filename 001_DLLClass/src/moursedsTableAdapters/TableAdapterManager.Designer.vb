@@ -1331,8 +1331,8 @@ Namespace moursedsTableAdapters
                 '
                 If (Not (Me._countrytableTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._countrytableTableAdapter, Me._countrytableTableAdapter.Connection)
-                    Me._countrytableTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._countrytableTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._countrytableTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._countrytableTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._countrytableTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._countrytableTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._countrytableTableAdapter.Adapter)
@@ -1340,8 +1340,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._grouptableTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._grouptableTableAdapter, Me._grouptableTableAdapter.Connection)
-                    Me._grouptableTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._grouptableTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._grouptableTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._grouptableTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._grouptableTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._grouptableTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._grouptableTableAdapter.Adapter)
@@ -1349,8 +1349,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._contactgroupTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._contactgroupTableAdapter, Me._contactgroupTableAdapter.Connection)
-                    Me._contactgroupTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._contactgroupTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._contactgroupTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._contactgroupTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._contactgroupTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._contactgroupTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._contactgroupTableAdapter.Adapter)
@@ -1358,8 +1358,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._messagebodyTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._messagebodyTableAdapter, Me._messagebodyTableAdapter.Connection)
-                    Me._messagebodyTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._messagebodyTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._messagebodyTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._messagebodyTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._messagebodyTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._messagebodyTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._messagebodyTableAdapter.Adapter)
@@ -1367,8 +1367,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._queuemessageTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._queuemessageTableAdapter, Me._queuemessageTableAdapter.Connection)
-                    Me._queuemessageTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._queuemessageTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._queuemessageTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._queuemessageTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._queuemessageTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._queuemessageTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._queuemessageTableAdapter.Adapter)
@@ -1376,8 +1376,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._mireRa_ContactsTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._mireRa_ContactsTableAdapter, Me._mireRa_ContactsTableAdapter.Connection)
-                    Me._mireRa_ContactsTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._mireRa_ContactsTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._mireRa_ContactsTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._mireRa_ContactsTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._mireRa_ContactsTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._mireRa_ContactsTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._mireRa_ContactsTableAdapter.Adapter)
@@ -1385,8 +1385,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._batchesTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._batchesTableAdapter, Me._batchesTableAdapter.Connection)
-                    Me._batchesTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._batchesTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._batchesTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._batchesTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._batchesTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._batchesTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._batchesTableAdapter.Adapter)
@@ -1394,8 +1394,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._messagesTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._messagesTableAdapter, Me._messagesTableAdapter.Connection)
-                    Me._messagesTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._messagesTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._messagesTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._messagesTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._messagesTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._messagesTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._messagesTableAdapter.Adapter)
@@ -1403,8 +1403,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._dbo_MIRERA_DefCountryGMTTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._dbo_MIRERA_DefCountryGMTTableAdapter, Me._dbo_MIRERA_DefCountryGMTTableAdapter.Connection)
-                    Me._dbo_MIRERA_DefCountryGMTTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._dbo_MIRERA_DefCountryGMTTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._dbo_MIRERA_DefCountryGMTTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._dbo_MIRERA_DefCountryGMTTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._dbo_MIRERA_DefCountryGMTTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._dbo_MIRERA_DefCountryGMTTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._dbo_MIRERA_DefCountryGMTTableAdapter.Adapter)
@@ -1412,8 +1412,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._batchRcvListTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._batchRcvListTableAdapter, Me._batchRcvListTableAdapter.Connection)
-                    Me._batchRcvListTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._batchRcvListTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._batchRcvListTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._batchRcvListTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._batchRcvListTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._batchRcvListTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._batchRcvListTableAdapter.Adapter)
@@ -1421,8 +1421,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._batchReceiversTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._batchReceiversTableAdapter, Me._batchReceiversTableAdapter.Connection)
-                    Me._batchReceiversTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._batchReceiversTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._batchReceiversTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._batchReceiversTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._batchReceiversTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._batchReceiversTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._batchReceiversTableAdapter.Adapter)
@@ -1430,8 +1430,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._mireRa_ContactsFullNameBybatchTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._mireRa_ContactsFullNameBybatchTableAdapter, Me._mireRa_ContactsFullNameBybatchTableAdapter.Connection)
-                    Me._mireRa_ContactsFullNameBybatchTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._mireRa_ContactsFullNameBybatchTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._mireRa_ContactsFullNameBybatchTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._mireRa_ContactsFullNameBybatchTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._mireRa_ContactsFullNameBybatchTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._mireRa_ContactsFullNameBybatchTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._mireRa_ContactsFullNameBybatchTableAdapter.Adapter)
@@ -1439,8 +1439,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._grouptableByBatchTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._grouptableByBatchTableAdapter, Me._grouptableByBatchTableAdapter.Connection)
-                    Me._grouptableByBatchTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._grouptableByBatchTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._grouptableByBatchTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._grouptableByBatchTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._grouptableByBatchTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._grouptableByBatchTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._grouptableByBatchTableAdapter.Adapter)
@@ -1448,8 +1448,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._batchRcvListAdditionalNbTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._batchRcvListAdditionalNbTableAdapter, Me._batchRcvListAdditionalNbTableAdapter.Connection)
-                    Me._batchRcvListAdditionalNbTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._batchRcvListAdditionalNbTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._batchRcvListAdditionalNbTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._batchRcvListAdditionalNbTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._batchRcvListAdditionalNbTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._batchRcvListAdditionalNbTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._batchRcvListAdditionalNbTableAdapter.Adapter)
@@ -1457,8 +1457,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._batchRcvListUploadFileTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._batchRcvListUploadFileTableAdapter, Me._batchRcvListUploadFileTableAdapter.Connection)
-                    Me._batchRcvListUploadFileTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._batchRcvListUploadFileTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._batchRcvListUploadFileTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._batchRcvListUploadFileTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._batchRcvListUploadFileTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._batchRcvListUploadFileTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._batchRcvListUploadFileTableAdapter.Adapter)
@@ -1466,8 +1466,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._serverContactGroupSyncTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._serverContactGroupSyncTableAdapter, Me._serverContactGroupSyncTableAdapter.Connection)
-                    Me._serverContactGroupSyncTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._serverContactGroupSyncTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._serverContactGroupSyncTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._serverContactGroupSyncTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._serverContactGroupSyncTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._serverContactGroupSyncTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._serverContactGroupSyncTableAdapter.Adapter)
@@ -1475,8 +1475,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._serverContactGroupContactSyncTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._serverContactGroupContactSyncTableAdapter, Me._serverContactGroupContactSyncTableAdapter.Connection)
-                    Me._serverContactGroupContactSyncTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._serverContactGroupContactSyncTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._serverContactGroupContactSyncTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._serverContactGroupContactSyncTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._serverContactGroupContactSyncTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._serverContactGroupContactSyncTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._serverContactGroupContactSyncTableAdapter.Adapter)
@@ -1484,8 +1484,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._serverContactSyncTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._serverContactSyncTableAdapter, Me._serverContactSyncTableAdapter.Connection)
-                    Me._serverContactSyncTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._serverContactSyncTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._serverContactSyncTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._serverContactSyncTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._serverContactSyncTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._serverContactSyncTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._serverContactSyncTableAdapter.Adapter)
@@ -1493,8 +1493,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._contactgroup1TableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._contactgroup1TableAdapter, Me._contactgroup1TableAdapter.Connection)
-                    Me._contactgroup1TableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._contactgroup1TableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._contactgroup1TableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._contactgroup1TableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._contactgroup1TableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._contactgroup1TableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._contactgroup1TableAdapter.Adapter)
@@ -1502,8 +1502,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._deletedcontactTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._deletedcontactTableAdapter, Me._deletedcontactTableAdapter.Connection)
-                    Me._deletedcontactTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._deletedcontactTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._deletedcontactTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._deletedcontactTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._deletedcontactTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._deletedcontactTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._deletedcontactTableAdapter.Adapter)
@@ -1511,8 +1511,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._deletedContactGroupTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._deletedContactGroupTableAdapter, Me._deletedContactGroupTableAdapter.Connection)
-                    Me._deletedContactGroupTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._deletedContactGroupTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._deletedContactGroupTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._deletedContactGroupTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._deletedContactGroupTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._deletedContactGroupTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._deletedContactGroupTableAdapter.Adapter)
@@ -1520,8 +1520,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._deletedGroupTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._deletedGroupTableAdapter, Me._deletedGroupTableAdapter.Connection)
-                    Me._deletedGroupTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._deletedGroupTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._deletedGroupTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._deletedGroupTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._deletedGroupTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._deletedGroupTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._deletedGroupTableAdapter.Adapter)
@@ -1529,8 +1529,8 @@ Namespace moursedsTableAdapters
                 End If
                 If (Not (Me._deliveryReportTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._deliveryReportTableAdapter, Me._deliveryReportTableAdapter.Connection)
-                    Me._deliveryReportTableAdapter.Connection = CType(workConnection,Global.System.Data.OleDb.OleDbConnection)
-                    Me._deliveryReportTableAdapter.Transaction = CType(workTransaction,Global.System.Data.OleDb.OleDbTransaction)
+                    Me._deliveryReportTableAdapter.Connection = CType(workConnection,Global.Mono.Data.Sqlite.SqliteConnection)
+                    Me._deliveryReportTableAdapter.Transaction = CType(workTransaction,Global.Mono.Data.Sqlite.SqliteTransaction)
                     If Me._deliveryReportTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._deliveryReportTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._deliveryReportTableAdapter.Adapter)
@@ -1594,95 +1594,95 @@ Namespace moursedsTableAdapters
                     workConnection.Close
                 End If
                 If (Not (Me._countrytableTableAdapter) Is Nothing) Then
-                    Me._countrytableTableAdapter.Connection = CType(revertConnections(Me._countrytableTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._countrytableTableAdapter.Connection = CType(revertConnections(Me._countrytableTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._countrytableTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._grouptableTableAdapter) Is Nothing) Then
-                    Me._grouptableTableAdapter.Connection = CType(revertConnections(Me._grouptableTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._grouptableTableAdapter.Connection = CType(revertConnections(Me._grouptableTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._grouptableTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._contactgroupTableAdapter) Is Nothing) Then
-                    Me._contactgroupTableAdapter.Connection = CType(revertConnections(Me._contactgroupTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._contactgroupTableAdapter.Connection = CType(revertConnections(Me._contactgroupTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._contactgroupTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._messagebodyTableAdapter) Is Nothing) Then
-                    Me._messagebodyTableAdapter.Connection = CType(revertConnections(Me._messagebodyTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._messagebodyTableAdapter.Connection = CType(revertConnections(Me._messagebodyTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._messagebodyTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._queuemessageTableAdapter) Is Nothing) Then
-                    Me._queuemessageTableAdapter.Connection = CType(revertConnections(Me._queuemessageTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._queuemessageTableAdapter.Connection = CType(revertConnections(Me._queuemessageTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._queuemessageTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._mireRa_ContactsTableAdapter) Is Nothing) Then
-                    Me._mireRa_ContactsTableAdapter.Connection = CType(revertConnections(Me._mireRa_ContactsTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._mireRa_ContactsTableAdapter.Connection = CType(revertConnections(Me._mireRa_ContactsTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._mireRa_ContactsTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._batchesTableAdapter) Is Nothing) Then
-                    Me._batchesTableAdapter.Connection = CType(revertConnections(Me._batchesTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._batchesTableAdapter.Connection = CType(revertConnections(Me._batchesTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._batchesTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._messagesTableAdapter) Is Nothing) Then
-                    Me._messagesTableAdapter.Connection = CType(revertConnections(Me._messagesTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._messagesTableAdapter.Connection = CType(revertConnections(Me._messagesTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._messagesTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._dbo_MIRERA_DefCountryGMTTableAdapter) Is Nothing) Then
-                    Me._dbo_MIRERA_DefCountryGMTTableAdapter.Connection = CType(revertConnections(Me._dbo_MIRERA_DefCountryGMTTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._dbo_MIRERA_DefCountryGMTTableAdapter.Connection = CType(revertConnections(Me._dbo_MIRERA_DefCountryGMTTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._dbo_MIRERA_DefCountryGMTTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._batchRcvListTableAdapter) Is Nothing) Then
-                    Me._batchRcvListTableAdapter.Connection = CType(revertConnections(Me._batchRcvListTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._batchRcvListTableAdapter.Connection = CType(revertConnections(Me._batchRcvListTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._batchRcvListTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._batchReceiversTableAdapter) Is Nothing) Then
-                    Me._batchReceiversTableAdapter.Connection = CType(revertConnections(Me._batchReceiversTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._batchReceiversTableAdapter.Connection = CType(revertConnections(Me._batchReceiversTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._batchReceiversTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._mireRa_ContactsFullNameBybatchTableAdapter) Is Nothing) Then
-                    Me._mireRa_ContactsFullNameBybatchTableAdapter.Connection = CType(revertConnections(Me._mireRa_ContactsFullNameBybatchTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._mireRa_ContactsFullNameBybatchTableAdapter.Connection = CType(revertConnections(Me._mireRa_ContactsFullNameBybatchTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._mireRa_ContactsFullNameBybatchTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._grouptableByBatchTableAdapter) Is Nothing) Then
-                    Me._grouptableByBatchTableAdapter.Connection = CType(revertConnections(Me._grouptableByBatchTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._grouptableByBatchTableAdapter.Connection = CType(revertConnections(Me._grouptableByBatchTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._grouptableByBatchTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._batchRcvListAdditionalNbTableAdapter) Is Nothing) Then
-                    Me._batchRcvListAdditionalNbTableAdapter.Connection = CType(revertConnections(Me._batchRcvListAdditionalNbTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._batchRcvListAdditionalNbTableAdapter.Connection = CType(revertConnections(Me._batchRcvListAdditionalNbTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._batchRcvListAdditionalNbTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._batchRcvListUploadFileTableAdapter) Is Nothing) Then
-                    Me._batchRcvListUploadFileTableAdapter.Connection = CType(revertConnections(Me._batchRcvListUploadFileTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._batchRcvListUploadFileTableAdapter.Connection = CType(revertConnections(Me._batchRcvListUploadFileTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._batchRcvListUploadFileTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._serverContactGroupSyncTableAdapter) Is Nothing) Then
-                    Me._serverContactGroupSyncTableAdapter.Connection = CType(revertConnections(Me._serverContactGroupSyncTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._serverContactGroupSyncTableAdapter.Connection = CType(revertConnections(Me._serverContactGroupSyncTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._serverContactGroupSyncTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._serverContactGroupContactSyncTableAdapter) Is Nothing) Then
-                    Me._serverContactGroupContactSyncTableAdapter.Connection = CType(revertConnections(Me._serverContactGroupContactSyncTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._serverContactGroupContactSyncTableAdapter.Connection = CType(revertConnections(Me._serverContactGroupContactSyncTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._serverContactGroupContactSyncTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._serverContactSyncTableAdapter) Is Nothing) Then
-                    Me._serverContactSyncTableAdapter.Connection = CType(revertConnections(Me._serverContactSyncTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._serverContactSyncTableAdapter.Connection = CType(revertConnections(Me._serverContactSyncTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._serverContactSyncTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._contactgroup1TableAdapter) Is Nothing) Then
-                    Me._contactgroup1TableAdapter.Connection = CType(revertConnections(Me._contactgroup1TableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._contactgroup1TableAdapter.Connection = CType(revertConnections(Me._contactgroup1TableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._contactgroup1TableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._deletedcontactTableAdapter) Is Nothing) Then
-                    Me._deletedcontactTableAdapter.Connection = CType(revertConnections(Me._deletedcontactTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._deletedcontactTableAdapter.Connection = CType(revertConnections(Me._deletedcontactTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._deletedcontactTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._deletedContactGroupTableAdapter) Is Nothing) Then
-                    Me._deletedContactGroupTableAdapter.Connection = CType(revertConnections(Me._deletedContactGroupTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._deletedContactGroupTableAdapter.Connection = CType(revertConnections(Me._deletedContactGroupTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._deletedContactGroupTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._deletedGroupTableAdapter) Is Nothing) Then
-                    Me._deletedGroupTableAdapter.Connection = CType(revertConnections(Me._deletedGroupTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._deletedGroupTableAdapter.Connection = CType(revertConnections(Me._deletedGroupTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._deletedGroupTableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._deliveryReportTableAdapter) Is Nothing) Then
-                    Me._deliveryReportTableAdapter.Connection = CType(revertConnections(Me._deliveryReportTableAdapter),Global.System.Data.OleDb.OleDbConnection)
+                    Me._deliveryReportTableAdapter.Connection = CType(revertConnections(Me._deliveryReportTableAdapter),Global.Mono.Data.Sqlite.SqliteConnection)
                     Me._deliveryReportTableAdapter.Transaction = Nothing
                 End If
                 If (0 < adaptersWithAcceptChangesDuringUpdate.Count) Then
