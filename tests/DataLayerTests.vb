@@ -5,17 +5,11 @@
 ''' </summary>
 Public Class DataLayerTests
 
-    Private ReadOnly dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalnerel-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dir As String = Database.Fresh()
     Private ReadOnly tables As New DLLClass.DBAddTables
     Private ReadOnly contacts As New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
     Private ReadOnly groups As New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
     Private ReadOnly links As New jalnerel.jalnereldsTableAdapters.contactgroup1TableAdapter
-
-    Public Sub New()
-        IO.Directory.CreateDirectory(dir)
-        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-        tables.GetSetTables()
-    End Sub
 
     ''' <summary>A local contact with every field set, and the given server id; answers its ContactID.</summary>
     Private Function AddContact(ByVal fname As String, ByVal mobile As String, ByVal serverId As Integer) As Integer

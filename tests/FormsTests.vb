@@ -4,10 +4,7 @@
 Public Class FormsTests
 
     Public Sub New()
-        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "jalnerel-" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(dir)
-        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-        Call New DLLClass.DBAddTables().GetSetTables()
+        Database.Fresh()
         SyncLock Ui.Messages
             Ui.Messages.Clear()
         End SyncLock

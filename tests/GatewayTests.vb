@@ -10,10 +10,7 @@ Public Class GatewayTests
     Private ReadOnly reports As New jalnerel.jalnereldsTableAdapters.DeliveryReportTableAdapter
 
     Public Sub New()
-        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "jalnerel-" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(dir)
-        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-        Call New DLLClass.DBAddTables().GetSetTables()
+        Database.Fresh()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -178,19 +178,25 @@ Public Class MDIJALNEREL
 
     ''' <summary>Sends every pending batch without showing the send window (after login and after custom messages).</summary>
     Public Sub SendAuto()
-        FormSendBatch.SendAuto()
+        Using send As New FormSendBatch
+            send.SendAuto()
+        End Using
     End Sub
 
     ''' <summary>Shows the modal send window for every pending batch; it answers Cancel (2) when it closes itself.</summary>
     Public Function SendAutoReturn() As DialogResult
-        FormSendBatch.batchidtosend = -1
-        Return FormSendBatch.ShowDialog()
+        Using send As New FormSendBatch
+            send.batchidtosend = -1
+            Return send.ShowDialog()
+        End Using
     End Function
 
     ''' <summary>Shows the modal send window for the one batch just stored.</summary>
     Public Sub SendByBatchId(ByVal batchid As Integer)
-        FormSendBatch.batchidtosend = batchid
-        FormSendBatch.ShowDialog()
+        Using send As New FormSendBatch
+            send.batchidtosend = batchid
+            send.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click

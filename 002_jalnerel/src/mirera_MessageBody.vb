@@ -35,7 +35,7 @@ Public Class mirera_MessageBody
     End Function
     <System.ComponentModel.DataObjectMethodAttribute(ComponentModel.DataObjectMethodType.Select, False)> _
     Public Function UpdateMessage(ByVal messagebody As String, ByVal IdMessage As Integer) As Integer
-
+        Return Adapter.UpdateMessage(messagebody, IdMessage)
     End Function
     ''' <summary>
     ''' This method has no DataObjectMethodAttribute, so designer data-source wizards will not list

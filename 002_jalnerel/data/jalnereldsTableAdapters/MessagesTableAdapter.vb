@@ -29,5 +29,9 @@ Namespace jalnereldsTableAdapters
         Public Overridable Function DeleteMessage(ByVal MessageId As Integer) As Integer
             Return Me.ExecuteNonQuery("DELETE FROM Messages WHERE (MessageId = ?)", MessageId)
         End Function
+        
+        Public Overridable Function UpdateMessage(ByVal MessageBody As String, ByVal MessageId As Integer) As Integer
+            Return Me.ExecuteNonQuery("UPDATE Messages SET MessageBody = ? WHERE (MessageId = ?)", MessageBody, MessageId)
+        End Function
     End Class
 End Namespace
