@@ -34,7 +34,9 @@ Public Module Ui
             SyncLock Messages
                 Messages.Add(CStr(field.GetValue(f)))
             End SyncLock
-            f.DialogResult = DialogResult.OK
+            ' A question (Yes/No) is answered Yes, as the user going on with the job answers it.
+            Dim buttons = CType(f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), MessageBoxButtons)
+            f.DialogResult = If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK)
             f.Close()
         Next
     End Sub

@@ -55,9 +55,7 @@ Public Class ClassSendMessage
                     countSuccess = countSuccess + 1
                     mireraBatchBll.Update(1, row.BatchID)
                     drTA.UpdateBatchIdServer(Statuse, "Wait For Delivery Report", row.BatchID)
-                    ' Returns after the first batch either way, so each call submits at most one
-                    ' pending batch.
-                    Return jalnerelWS.UpdateBatchStatus(SetSessionLogIN, Statuse)
+                    jalnerelWS.UpdateBatchStatus(SetSessionLogIN, Statuse)
                 Else
                     Return Statuse
                 End If

@@ -326,7 +326,7 @@ Public Class DBAddTables
                     updatemourcontacts = updatemourcontacts & " , ContactPOBox='" & SqlText(rowserver.ContactPOBox.Trim) & "'"
                 End If
 
-                If rowserver.ContactBirthday <> Nothing Then
+                If Not rowserver.IsContactBirthdayNull Then
                     updatemourcontacts = updatemourcontacts & " ,ContactBirthday='" & SqlText(rowserver.ContactBirthday) & "'"
                 End If
 

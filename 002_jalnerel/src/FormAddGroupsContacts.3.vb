@@ -71,6 +71,9 @@ Partial Public Class FormAddGroupsContacts
     End Sub
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
+        TextBoxAddGroup.Text = String.Empty
+        SetGroupid = -1
+        PanelAddGroup.Visible = False
     End Sub
 
     ''' <summary>

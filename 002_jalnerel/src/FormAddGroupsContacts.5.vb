@@ -86,7 +86,7 @@ Partial Public Class FormAddGroupsContacts
 
     End Sub
 
-    Private Sub TabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.TabIndexChanged
+    Private Sub TabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         If TabControl1.SelectedIndex = 0 Then
 
             If Not LBAllGroup.SelectedItem Is Nothing Then

@@ -154,7 +154,7 @@ Public Class FormCustomMessage
         ' is then matched against the GMT value member.
         Me.Dbo_MIRERA_DefCountryGMTTableAdapter.Fill(Me.Jalnerelds.dbo_MIRERA_DefCountryGMT)
         stimezone = TimeZone.CurrentTimeZone
-        cbGMT.SelectedValue = stimezone.GetUtcOffset(Now).TotalHours
+        cbGMT.SelectedValue = CDec(stimezone.GetUtcOffset(Now).TotalHours)
         dtptosend.Value = Now
         Dim dd As Integer = Date.Now.Minute
         cbminute.SelectedIndex = dd

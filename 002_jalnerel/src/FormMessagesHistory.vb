@@ -141,6 +141,14 @@ Public Class FormMessagesHistory
         End If
     End Sub
 
+    ' Mono's combo column shows the BatchStatus value itself, not its Type: look the name up.
+    Private Sub DGVMessageHistory_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DGVMessageHistory.CellFormatting
+        If e.ColumnIndex = Status.Index AndAlso IsNumeric(e.Value) Then
+            Dim found() As DataRow = Me.Jalnerelds.BatchStatus.Select("nb = " & CInt(e.Value))
+            If found.Length > 0 Then e.Value = found(0)("Type") : e.FormattingApplied = True
+        End If
+    End Sub
+
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Me.Panel1.Visible = False
     End Sub

@@ -70,7 +70,7 @@ Public Class FormSendSms
         STimeZone = System.TimeZone.CurrentTimeZone
         ' SelectedValue must equal a GMT value, e.g. an offset of +2 hours selects the row whose
         ' GMT is 2.
-        Me.cbGMT.SelectedValue = STimeZone.GetUtcOffset(Now).TotalHours
+        Me.cbGMT.SelectedValue = CDec(STimeZone.GetUtcOffset(Now).TotalHours)
         Me.dtptosend.Value = Now
         Dim currentminute As Integer = Date.Now.Minute
         ' The index equals the minute or hour because the lists are in order.
@@ -596,7 +596,7 @@ Public Class FormSendSms
         Me.Dbo_MIRERA_DefCountryGMTTableAdapter.FillByGmt(Me.Jalnerelds1.dbo_MIRERA_DefCountryGMT)
 
         STimeZone = System.TimeZone.CurrentTimeZone ' get System Time Zone
-        Me.cbGMT.SelectedValue = STimeZone.GetUtcOffset(Now).TotalHours
+        Me.cbGMT.SelectedValue = CDec(STimeZone.GetUtcOffset(Now).TotalHours)
         Me.dtptosend.Value = Now
         Dim currentminute As Integer = Date.Now.Minute
         Me.cbminute.SelectedIndex = currentminute
@@ -679,15 +679,17 @@ Public Class FormSendSms
 
                 Else
                     ' A fully checked group is stored as one group entry, and its members are read
-                    ' from the database, not from the tree. Their numbers are never added to
-                    ' uniqID.
+                    ' from the database, not from the tree.
                     objBatchRcvList.InsertBatchRcvList(batchid, -1, n.Name, -1, -1)
                     Dim Contactstab As New jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
                     Dim contactsdt As New jalnerelds.MIRERA_ContactsDataTable
                     contactsdt = Contactstab.GetDataByGroupId(CInt(n.Name))
                     For Each cont As jalnerelds.MIRERA_ContactsRow In contactsdt.Rows
-                        ObjbatchRecivers.InsertBatchReceivers(batchid, cont.ContactMobile, cont.ContactID)
-                        tableadapterreport.InsertNew(batchid, cont.ContactMobile.Replace("-", ""))
+                        If (uniqID.IndexOf(cont.ContactMobile) = -1) Then
+                            uniqID = uniqID & "(" & cont.ContactMobile & ")"
+                            ObjbatchRecivers.InsertBatchReceivers(batchid, cont.ContactMobile, cont.ContactID)
+                            tableadapterreport.InsertNew(batchid, cont.ContactMobile.Replace("-", ""))
+                        End If
                     Next
                 End If
             End If
@@ -741,7 +743,6 @@ Public Class FormSendSms
     End Function 'InsertBatches
     ''' <summary>
     ''' Follows the same selection rules as InsertBatches, so the total matches what it inserts.
-    ''' Whole groups are counted from the database without removing duplicate numbers.
     ''' </summary>
     Public Function GetreceiverCount() As Integer
 
@@ -763,7 +764,12 @@ Public Class FormSendSms
                 If (n.Checked = True) Then
                     Dim Contactstab As New jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
 
-                    maxrec = maxrec + Contactstab.GetDataByGroupId(CInt(n.Name)).Rows.Count()
+                    For Each cont As jalnerelds.MIRERA_ContactsRow In Contactstab.GetDataByGroupId(CInt(n.Name)).Rows
+                        If (uniqID.IndexOf(cont.ContactMobile) = -1) Then
+                            uniqID = uniqID & "(" & cont.ContactMobile & ")"
+                            maxrec = maxrec + 1
+                        End If
+                    Next
 
                 Else
                     For Each n2 As TreeNode In n.Nodes

@@ -126,7 +126,12 @@ Public Class MDIJALNEREL
         ShowStatusTexts()
     End Sub
 
+    ''' <summary>
+    ''' Shows the form inside the main window. Under Mono the windows inside share the main
+    ''' window's BindingContext, and only the first one's bound lists fill: each gets its own.
+    ''' </summary>
     Private Shared Sub OpenChild(ByVal child As Form)
+        child.BindingContext = New BindingContext
         child.MdiParent = shownWindow
         child.Show()
         child.BringToFront()

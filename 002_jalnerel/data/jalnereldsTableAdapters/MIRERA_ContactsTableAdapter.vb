@@ -63,8 +63,9 @@ Namespace jalnereldsTableAdapters
             Return Me.GetDataBy(Of jalnerelds.MIRERA_ContactsDataTable)(SelectContactsWithServerId & " WHERE (ServerId = ?)", ServerId)
         End Function
         
+        '''<summary>Contacts on the server, for the sync's push (DBAddTables.UpdateAppMaster): a text left empty (NULL) reads as "", which the push leaves out.</summary>
         Public Overridable Function GetDataByServerIdNotEmpty() As jalnerelds.MIRERA_ContactsDataTable
-            Return Me.GetDataBy(Of jalnerelds.MIRERA_ContactsDataTable)(SelectContactsWithServerId & " WHERE (ServerId > 0)")
+            Return Me.GetDataBy(Of jalnerelds.MIRERA_ContactsDataTable)("SELECT ContactID, ContactFName, IFNULL(ContactMiddleName, '') AS ContactMiddleName, ContactLName, IFNULL(ContactTitle, '') AS ContactTitle, IFNULL(ContactNickName, '') AS ContactNickName, IFNULL(ContactCompany, '') AS ContactCompany, IFNULL(CantactDepartment, '') AS CantactDepartment, ContactJobTitle, IFNULL(ContactPhone, '') AS ContactPhone, ContactMobile, IFNULL(ContactFax, '') AS ContactFax, IFNULL(ContactEmail, '') AS ContactEmail, IFNULL(ContactArea, '') AS ContactArea, IFNULL(ContactCity, '') AS ContactCity, IFNULL(ContactPOBox, '') AS ContactPOBox, LinkCountry, LinkUser, LinkOperator, IsCreator, IFNULL(ContactBirthday, '') AS ContactBirthday, ServerId FROM MIRERA_Contacts WHERE (ServerId > 0)")
         End Function
         
         Public Overridable Function GetDataServerIdEmpty() As jalnerelds.MIRERA_ContactsDataTable
