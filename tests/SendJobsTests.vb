@@ -37,25 +37,6 @@ Public Class SendJobsTests
         gateway.Dispose()
     End Sub
 
-    Private Shared ReadOnly Property Main As jalnerel.MDIJALNEREL
-        Get
-            Return jalnerel.My.MyProject.Forms.MDIJALNEREL
-        End Get
-    End Property
-
-    Private Shared Function Open(Of T As Form)(ByVal entry As ToolStripMenuItem) As T
-        Main.Show()
-        entry.PerformClick()
-        Return Main.MdiChildren.OfType(Of T).Single()
-    End Function
-
-    Private Shared Sub LogIn(ByVal user As String)
-        Dim login = Open(Of jalnerel.Formlogin)(Main.LogInToolStripMenuItem)
-        login.TextBoxusername.Text = user
-        login.TextBoxPassword.Text = user
-        login.Buttonlogin.PerformClick()
-    End Sub
-
     ''' <summary>
     ''' A batch to send now as the new SMS window stores it: to group Friends (Ann), contact Cid,
     ''' the workbook numbers.xls with one number and the typed number 961-70111222; its id.

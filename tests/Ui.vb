@@ -66,4 +66,25 @@ Public Module Ui
         Loop While Date.Now < until
         Return False
     End Function
+    ''' <summary>The main window, as the program's forms reach it.</summary>
+    Public ReadOnly Property Main As jalnerel.MDIJALNEREL
+        Get
+            Return jalnerel.My.MyProject.Forms.MDIJALNEREL
+        End Get
+    End Property
+
+    ''' <summary>Clicks the main window's menu entry; the window it opened inside.</summary>
+    Public Function Open(Of T As Form)(ByVal entry As ToolStripMenuItem) As T
+        Main.Show()
+        entry.PerformClick()
+        Return Main.MdiChildren.OfType(Of T).Single()
+    End Function
+
+    ''' <summary>Logs in through the login form (the stand-in's passwords are the user names).</summary>
+    Public Sub LogIn(ByVal user As String)
+        Dim login = Open(Of jalnerel.Formlogin)(Main.LogInToolStripMenuItem)
+        login.TextBoxusername.Text = user
+        login.TextBoxPassword.Text = user
+        login.Buttonlogin.PerformClick()
+    End Sub
 End Module

@@ -22,25 +22,6 @@ Public Class WriteMessageTests
         Next
     End Sub
 
-    Private Shared ReadOnly Property Main As jalnerel.MDIJALNEREL
-        Get
-            Return jalnerel.My.MyProject.Forms.MDIJALNEREL
-        End Get
-    End Property
-
-    Private Shared Function Open(Of T As Form)(ByVal entry As ToolStripMenuItem) As T
-        Main.Show()
-        entry.PerformClick()
-        Return Main.MdiChildren.OfType(Of T).Single()
-    End Function
-
-    Private Shared Sub LogIn(ByVal user As String)
-        Dim login = Open(Of jalnerel.Formlogin)(Main.LogInToolStripMenuItem)
-        login.TextBoxusername.Text = user
-        login.TextBoxPassword.Text = user
-        login.Buttonlogin.PerformClick()
-    End Sub
-
     Private Shared Sub LogOut()
         Dim login = Open(Of jalnerel.Formlogin)(Main.LogInToolStripMenuItem)
         login.Buttonlogin.PerformClick()
