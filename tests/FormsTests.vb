@@ -5,9 +5,7 @@ Public Class FormsTests
 
     Public Sub New()
         Database.Fresh()
-        SyncLock Ui.Messages
-            Ui.Messages.Clear()
-        End SyncLock
+        Ui.TakeMessages()
     End Sub
 
     <Fact>

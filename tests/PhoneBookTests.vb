@@ -8,9 +8,7 @@ Public Class PhoneBookTests
     Private ReadOnly links As New jalnerel.jalnereldsTableAdapters.contactgroupTableAdapter
 
     Public Sub New()
-        SyncLock Ui.Messages
-            Ui.Messages.Clear()
-        End SyncLock
+        Ui.TakeMessages()
     End Sub
 
     ''' <summary>Opens the phone book from the main window's menu.</summary>

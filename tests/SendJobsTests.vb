@@ -11,9 +11,7 @@ Public Class SendJobsTests
 
     Public Sub New()
         Database.Fresh()
-        SyncLock Ui.Messages
-            Ui.Messages.Clear()
-        End SyncLock
+        Ui.TakeMessages()
         ' The phone book: group Friends with Ann, and Cid in no group.
         Dim contacts As New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
         Dim groups As New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter

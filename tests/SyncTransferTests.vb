@@ -12,9 +12,7 @@ Public Class SyncTransferTests
 
     Public Sub New()
         Database.Fresh()
-        SyncLock Ui.Messages
-            Ui.Messages.Clear()
-        End SyncLock
+        Ui.TakeMessages()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -50,10 +48,7 @@ Public Class SyncTransferTests
         Ui.Run(Sub()
                    Assert.True(jalnerel.My.MyProject.Forms.MDIJALNEREL.MenuStrip1.Enabled)
                    form.Close()
-                   SyncLock Ui.Messages
-                       shown = Ui.Messages.ToArray()
-                       Ui.Messages.Clear()
-                   End SyncLock
+                   shown = Ui.TakeMessages()
                End Sub)
         Return shown
     End Function
@@ -126,10 +121,7 @@ Public Class SyncTransferTests
                    form.TextBoxBalance.Text = credits
                    form.ButtonTransfer.PerformClick()
                    form.Close()
-                   SyncLock Ui.Messages
-                       shown = Ui.Messages.ToArray()
-                       Ui.Messages.Clear()
-                   End SyncLock
+                   shown = Ui.TakeMessages()
                End Sub)
         Return shown
     End Function

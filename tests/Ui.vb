@@ -87,4 +87,13 @@ Public Module Ui
         login.TextBoxPassword.Text = user
         login.Buttonlogin.PerformClick()
     End Sub
+
+    ''' <summary>The message box texts shown since the last call; the record starts anew.</summary>
+    Public Function TakeMessages() As String()
+        SyncLock Messages
+            Dim shown = Messages.ToArray()
+            Messages.Clear()
+            Return shown
+        End SyncLock
+    End Function
 End Module

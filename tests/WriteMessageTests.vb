@@ -9,9 +9,7 @@ Public Class WriteMessageTests
     Private ReadOnly receivers As New jalnerel.jalnereldsTableAdapters.BatchReceiversTableAdapter
 
     Public Sub New()
-        SyncLock Ui.Messages
-            Ui.Messages.Clear()
-        End SyncLock
+        Ui.TakeMessages()
         ' The phone book: group Friends with Ann and Bob, and Cid in no group.
         Dim contacts As New jalnerel.jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
         Dim groups As New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
