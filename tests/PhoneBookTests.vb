@@ -33,6 +33,16 @@ Public Class PhoneBookTests
         timer.Start()
     End Sub
 
+    ''' <summary>Clicks the row's first shown cell with the mouse button's messages, as the user does.</summary>
+    Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal index As Integer)
+        Dim cell = grid.GetCellDisplayRectangle(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, index, False)
+        Dim point As New IntPtr((cell.Y + cell.Height \ 2) << 16 Or (cell.X + cell.Width \ 2))
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each msg In {&H201, &H202}
+            wndProc.Invoke(grid, {Message.Create(grid.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), point)})
+        Next
+    End Sub
+
     ''' <summary>The grid's row that shows the text.</summary>
     Private Shared Function Row(ByVal grid As DataGridView, ByVal text As String) As DataGridViewRow
         Return grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value) = text))
@@ -92,7 +102,7 @@ Public Class PhoneBookTests
                    ' Maya moved into the group, Rami out of it.
                    book.TabControl1.SelectedTab = book.TabPageGroups
                    Assert.Equal({"Rami Haddad"}, Cells(book.DGVContactInGroup, "ContactFNameDataGridViewTextBoxColumn1"))
-                   book.DGVContacts.Rows(0).Selected = True
+                   ClickRow(book.DGVContacts, 0)
                    book.GlassButtonSaveOne.PerformClick()
                    Row(book.DGVContactInGroup, "Rami Haddad").Selected = True
                    book.GlassButtonRemoveOne.PerformClick()
@@ -173,26 +183,32 @@ Public Class PhoneBookTests
         Dim groups As New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
         groups.InsertWithServerId("Family", 601)
         groups.Addgroup("Local")
+        groups.Addgroup("Empty")
         contacts.InsertwithServerId("Rami", "", "Haddad", "", "", "", "", 0, "", "961-3123456", "", "", "", "", "", 1, Nothing, 501)
         contacts.InsertwithServerId("Maya", "", "Khoury", "", "", "", "", 0, "", "961-70111222", "", "", "", "", "", 1, Nothing, 502)
         Dim serverLinks As New jalnerel.jalnereldsTableAdapters.contactgroup1TableAdapter
         serverLinks.Insert(1, 1, 701, 501, 601)
         serverLinks.Insert(2, 1, 702, 502, 601)
         serverLinks.Insert(2, 2, 0, 502, 0)
+        serverLinks.Insert(1, 2, 703, 501, 0)
         Ui.Run(Sub()
                    Dim book = Open()
+                   ' Each of Rami's links is logged, whichever group is selected, an empty one too.
+                   book.LBAllGroup.SelectedValue = 3
                    book.TabControl1.SelectedTab = book.TabPageContacts
                    book.DGVAllContacts.CurrentCell = Row(book.DGVAllContacts, "Rami").Cells(1)
                    book.ButtonDeleteContact.PerformClick()
                    book.TabControl1.SelectedTab = book.TabPageGroups
-                   book.ButtonDelete.PerformClick()
-                   book.ButtonDelete.PerformClick()
+                   For i = 1 To 3
+                       book.LBAllGroup.SelectedIndex = 0
+                       book.ButtonDelete.PerformClick()
+                   Next
                    Assert.Empty(book.LBAllGroup.Items)
                    book.Close()
                End Sub)
         Assert.Equal({"1 501"}, Values(New jalnerel.jalnereldsTableAdapters.DeletedcontactTableAdapter().GetData(), "Deletecontactid", "Serverid"))
         Assert.Equal({"1 601"}, Values(New jalnerel.jalnereldsTableAdapters.DeletedGroupTableAdapter().GetData(), "DeleteGroupid", "Serverid"))
-        Assert.Equal({"701 1", "702 2"}, Values(New jalnerel.jalnereldsTableAdapters.DeletedContactGroupTableAdapter().GetData(), "ServerContactGroupID", "ContactGroup"))
+        Assert.Equal({"701 1", "703 4", "702 2"}, Values(New jalnerel.jalnereldsTableAdapters.DeletedContactGroupTableAdapter().GetData(), "ServerContactGroupID", "ContactGroup"))
         Assert.Equal({"Maya"}, Values(contacts.GetData(), "ContactFName"))
     End Sub
 
@@ -203,10 +219,16 @@ Public Class PhoneBookTests
                    Dim book = Open()
                    book.TabControl1.SelectedTab = book.TabPageContacts
                    book.ButtonImport.PerformClick()
-                   AnswerFileDialog(book.ofdExcel, Workbook({"Lina", "Saab", 3555666}, {"Bad", "Number", 4555666, 961}, {"Again", "Rami", "3123456"}, {"No", Nothing, 3777888}))
+                   book.TextBoxNewGroupAdd.Text = "First"
+                   AnswerFileDialog(book.ofdExcel, Workbook({"Lina", "Saab", "03555666"}, {"Bad", "Number", 4555666, 961}, {"Again", "Rami", "03123456"}, {"No", Nothing, 3777888}))
                    book.GlassButton2.PerformClick()
-                   Assert.Equal({"Error on line(s)3-", "Number already exist: 961-3123456,", "Required Informations are missing in line(s) 5 "}, Ui.Messages)
-                   Assert.Equal({"Haddad", "Saab"}, Cells(book.DGVAllContacts, "ContactLNameDataGridViewTextBoxColumn"))
+                   Assert.Equal({"Error on line(s)3-", "Number already exist: 961-03123456,", "Required Informations are missing in line(s) 5 "}, Ui.Messages)
+                   Assert.Equal({"961-3123456", "961-3555666"}, Cells(book.DGVAllContacts, "ContactMobileDataGridViewTextBoxColumn"))
+                   ' A second import, into no group: the first one's group is not chosen again.
+                   book.ButtonImport.PerformClick()
+                   AnswerFileDialog(book.ofdExcel, Workbook({"Omar", "Aziz", 3999000}))
+                   book.GlassButton2.PerformClick()
+                   Assert.Single(links.Getcontactgroup(1))
                    book.Close()
                End Sub)
     End Sub

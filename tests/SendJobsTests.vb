@@ -121,10 +121,12 @@ Public Class SendJobsTests
                    LogIn("friend")
                    Assert.Equal("Balance: 20", Main.ToolStripStatusBalance.Text)
                    Dim outbox = Open(Of jalnerel.FormOutbox)(Main.OutboxToolStripMenuItem)
+                   Main.SetOutboxCount()
                    Dim nodes = DriveSendWindow()
                    outbox.GlassButton1.PerformClick()
                    Assert.Equal({"1 Cheap   ::(SEND SUCCESSFULLY)", "2 Dear   ::(YOU DON'T HAVE ENOUGH CREDIT)", "3 "}, nodes)
                    Assert.Equal(1, outbox.DGVMessageHistory.Rows.Count)
+                   Assert.Equal("Outbox: 1", Main.ToolStripStatusOutbox.Text)
                End Sub)
         Assert.True(Ui.WaitFor(Function() Main.ToolStripStatusBalance.Text = "Balance: 16"))
         Assert.Equal(1, Status(cheap))
@@ -205,7 +207,11 @@ Public Class SendJobsTests
                    ' The Delete key on the selected row, as the user deletes it.
                    GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
                    Assert.Equal(3, grid.Rows.Count)
+                   ' A report stored while the window is open shows on Refresh.
+                   reports.InsertNew(id, "9613000000")
+                   report.GlassButton1.PerformClick()
+                   Assert.Equal(4, grid.Rows.Count)
                End Sub)
-        Assert.Equal(3, reports.GetDataByBatchId(id).Count)
+        Assert.Equal(4, reports.GetDataByBatchId(id).Count)
     End Sub
 End Class

@@ -63,8 +63,10 @@ Public Class WriteMessageTests
                        Assert.Equal({"Jalnerel", "Demo"}, form.ComboBox1.Items.Cast(Of String))
                        form.ComboBox1.SelectedIndex = 1
                        form.TVGroups.Nodes(0).Checked = True
-                       form.TVContact.Nodes(0).Checked = True
-                       For Each number In {"03123456", "70111333"}
+                       form.TVContact.Nodes(0).Nodes(0).Checked = True
+                       For Each number In {"03123456", "70111333", "3999999"}
+                           ' The last one in the United States: 1-3999999, not Cid's 961-3999999.
+                           If number = "3999999" Then form.cbcountryname.SelectedValue = 5
                            form.TextBoxUnknownContact.Text = number
                            form.ButtonAdditionalNB.PerformClick()
                        Next
@@ -80,7 +82,8 @@ Public Class WriteMessageTests
                        form.ButtonSend.PerformClick()
 
                        Assert.Equal("Outbox: 1", Main.ToolStripStatusOutbox.Text)
-                       Assert.Equal("", form.TextBoxMessegeBody.Text)
+                       Assert.Equal("", form.TextBoxMessegeBody.Text & form.SetGetExcelFileName)
+                       Assert.False(form.TVContact.Nodes(0).Nodes(0).Checked)
                        form.GlassButton1.PerformClick()
                        Assert.True(IO.File.Exists(Application.StartupPath & "\Sample.xls"))
                        form.Close()
@@ -88,18 +91,18 @@ Public Class WriteMessageTests
                    End Sub)
         End Using
         Dim row = Batch(0)
-        Assert.Equal({0, 12, 1}, {row.BatchStatus, row.ReceiverCount, row.BatchType})
+        Assert.Equal({0, 14, 1}, {row.BatchStatus, row.ReceiverCount, row.BatchType})
         Assert.Equal("Demo", row.SenderID)
         Assert.Equal(New Date(2030, 5, 6, 7, 8, 1), row.SendDate)
         Assert.Equal(CDec(TimeZone.CurrentTimeZone.GetUtcOffset(Now).TotalHours), row.GMT)
         Dim saved As New jalnerel.jalnerelds.MessagesDataTable
         Call New jalnerel.jalnereldsTableAdapters.MessagesTableAdapter().Fill(saved)
         Assert.Equal(New String("a"c, 161), saved(0).MessageBody)
-        Assert.Equal({"33-5551234", "961-3123456", "961-3999999", "961-70111222", "961-70111333", "961-70222444"}, ReceiversOf(row.BatchID))
-        Assert.Equal(6, New jalnerel.jalnereldsTableAdapters.DeliveryReportTableAdapter().GetDataByBatchId(row.BatchID).Count)
+        Assert.Equal({"1-3999999", "33-5551234", "961-3123456", "961-3999999", "961-70111222", "961-70111333", "961-70222444"}, ReceiversOf(row.BatchID))
+        Assert.Equal(7, New jalnerel.jalnereldsTableAdapters.DeliveryReportTableAdapter().GetDataByBatchId(row.BatchID).Count)
         Dim typed As New jalnerel.jalnerelds.BatchRcvListAdditionalNbDataTable
         Call New jalnerel.jalnereldsTableAdapters.BatchRcvListAdditionalNbTableAdapter().FillForAdditionalNumber(typed, row.BatchID)
-        Assert.Equal({"961-70111333"}, typed.Rows.Cast(Of jalnerel.jalnerelds.BatchRcvListAdditionalNbRow).Select(Function(r) r.AdditionalNumber))
+        Assert.Equal({"961-70111333", "1-3999999"}, typed.Rows.Cast(Of jalnerel.jalnerelds.BatchRcvListAdditionalNbRow).Select(Function(r) r.AdditionalNumber))
         Dim group As New jalnerel.jalnerelds.grouptableByBatchDataTable
         Call New jalnerel.jalnereldsTableAdapters.grouptableByBatchTableAdapter().FillgourpBybatchid(group, row.BatchID)
         Assert.Equal({"Friends"}, group.Rows.Cast(Of jalnerel.jalnerelds.grouptableByBatchRow).Select(Function(g) g.groupname))
@@ -206,10 +209,15 @@ Public Class WriteMessageTests
                    form.TVContact.Nodes(0).Checked = True
                    form.ButtonSend.PerformClick()
                    Assert.Equal("Outbox: 3", Main.ToolStripStatusOutbox.Text)
+                   Assert.DoesNotContain(form.TVGroups.Nodes(0).Nodes.Cast(Of TreeNode), Function(n) n.Checked)
+                   form.TextBoxMessegeBody.Text = "now"
+                   form.TVContact.Nodes(0).Checked = True
+                   form.ButonSendNow.PerformClick()
                    form.Close()
                End Sub)
         Dim rows = batches.GetData().Rows.Cast(Of jalnerel.jalnerelds.BatchesRow)
-        Assert.Equal({"DrCid Roe hi", "MrAnnQLee hi", "MrBobRDay hi"}, rows.Select(Function(r) r.MessageBody).OrderBy(Function(b) b))
+        Assert.Equal({"DrCid Roe hi", "MrAnnQLee hi", "MrBobRDay hi", "now"}, rows.Select(Function(r) r.MessageBody).OrderBy(Function(b) b))
+        Assert.Equal({"now"}, rows.Where(Function(r) r.SendDate = New Date(2000, 1, 1, 12, 0, 0)).Select(Function(r) r.MessageBody))
         Assert.All(rows, Sub(r) Assert.Equal({1}, ReceiversOf(r.BatchID).Select(Function(m) 1)))
         Assert.All(rows, Sub(r) Assert.Equal({0, 1}, {r.BatchStatus, r.ReceiverCount}))
     End Sub

@@ -21,11 +21,10 @@ Partial Public Class FormAddGroupsContacts
 
 
             ' Links are copied to the deleted-links table before Deletecontactgroup runs, because
-            ' after that call the rows holding servercontactgroupid are gone. The second argument
-            ' always comes from the group currently selected in LBAllGroup, not from the link row.
+            ' after that call the rows holding servercontactgroupid are gone.
             ds_ctr = ctr.GetDataBycontactIdwithServerID(Me.SetContactid)
             For Each rowCont As jalnerelds.contactgroupRow In ds_ctr.Rows
-                DelCon.InsertQuery(rowCont("servercontactgroupid"), ctr.Getcontactgroup(LBAllGroup.SelectedValue)(0).idcontactgroup)
+                DelCon.InsertQuery(rowCont("servercontactgroupid"), rowCont.idcontactgroup)
             Next
             ctr.Deletecontactgroup(SetContactid)
 
@@ -131,10 +130,10 @@ Partial Public Class FormAddGroupsContacts
                     Dim newCountry As New mirera_country
                     Dim newContactGroup As New mirera_contactgroup
                     Dim idcon As Object = newCountry.GetByCallingCode(strcco)(0).idcountry
-                    ' Numbers are stored and matched as "code-number", with the cell trimmed. Code
-                    ' "44" and cell " 7000123 " give "44-7000123". A match adds the number to
-                    ' linerexist and inserts nothing.
-                    If newContact.GetDataExistmobileNumber(strcco & "-" & arr.GetValue(y, 3).ToString.Trim) = False Then
+                    ' Numbers are stored and matched as "code-number", with the number as
+                    ' NumberIsValid cleaned it. Code "961" and cell "03123456" give
+                    ' "961-3123456". A match adds the number to linerexist and inserts nothing.
+                    If newContact.GetDataExistmobileNumber(strcco & "-" & msg) = False Then
                         newContact.insertcontact(arr.GetValue(y, 1), _
                                                              IIf((arr.GetValue(y, 5) = Nothing), "", arr.GetValue(y, 5)), _
                                                              arr.GetValue(y, 2), _
@@ -143,7 +142,7 @@ Partial Public Class FormAddGroupsContacts
                                                              "", "", arr.GetValue(y, 13), _
                                                              -1, _
                                                              arr.GetValue(y, 12), _
-                                                             strcco & "-" & arr.GetValue(y, 3).ToString.Trim, _
+                                                             strcco & "-" & msg, _
                                                              arr.GetValue(y, 10), _
                                                              arr.GetValue(y, 9), _
                                                              arr.GetValue(y, 7), _
@@ -422,7 +421,7 @@ Partial Public Class FormAddGroupsContacts
     End Function
 
 
-    Private Sub DGVContacts_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVContacts.CellClick
+    Private Sub DGVContacts_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DGVContacts.CellMouseClick
         Try
             Dim dg As DataGridView = CType(sender, DataGridView)
             ' A header click gives RowIndex -1, which throws, and the empty Catch ignores it.

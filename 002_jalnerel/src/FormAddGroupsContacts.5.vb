@@ -21,6 +21,7 @@ Partial Public Class FormAddGroupsContacts
     End Sub
     Private Sub GlassButton2_Click(sender As Object, e As EventArgs) Handles GlassButton2.Click
         Dim CountOfGroups As Integer = 0
+        ListOfGroupForExcel.Clear()
         ' An empty box creates no group; only the checked rows below are then collected.
         If Not TextBoxNewGroupAdd.Text = String.Empty Then
             Dim m As New mirera_group

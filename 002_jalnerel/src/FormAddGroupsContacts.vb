@@ -25,9 +25,9 @@ Partial Public Class FormAddGroupsContacts
     ''' </summary>
     Private ExcelFileName As String = String.Empty
     ''' <summary>
-    ''' Created along with the form, so it is an empty list rather than Nothing before any group id
-    ''' is added. A List does not reject repeats, so the same group id can appear more than once
-    ''' unless the caller checks first.
+    ''' The groups chosen for the current import; each import's choice starts empty. A List does
+    ''' not reject repeats, so the same group id can appear more than once unless the caller
+    ''' checks first.
     ''' </summary>
     Private ListOfGroupForExcel As New List(Of Integer)
 

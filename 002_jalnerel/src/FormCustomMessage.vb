@@ -191,7 +191,6 @@ Public Class FormCustomMessage
         Else
             tstDate = New DateTime(2000, 1, 1, 12, 0, 0)
         End If
-        tstDate = dtptosend.Value
         Dim ct As New mirera_contact
         Dim dt As New jalnerelds.MIRERA_ContactsDataTable
         Dim mb As New mirera_MessageBody
@@ -299,7 +298,9 @@ Public Class FormCustomMessage
         Dim ndetxt As TreeNode
         For Each ndetxt In TVGroups.Nodes
             ndetxt.Checked = False
-
+            For Each ndchild As TreeNode In ndetxt.Nodes
+                ndchild.Checked = False
+            Next
         Next
         Dim ndectest As TreeNode
         For Each ndectest In TVContact.Nodes

@@ -1,6 +1,6 @@
 Public Class FormDeliveryReport
 
-    Private Sub FormDeliveryReport_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormDeliveryReport_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load, GlassButton1.Click
         ' ClearBeforeFill is True, so reloading replaces rows instead of appending.
         DeliveryReportTableAdapter.Fill(Jalnerelds.DeliveryReport)
     End Sub

@@ -564,8 +564,7 @@ Public Class FormSendSms
     End Sub
 
     ''' <summary>
-    ''' Only top-level contact nodes are unchecked here; contact children clear only through the
-    ''' cascade in TVContact_AfterCheck. Group members are cleared by the inner loop.
+    ''' Unchecks every group, contact and member, and forgets the imported workbook.
     ''' </summary>
     Public Sub ResetMe()
 
@@ -584,8 +583,11 @@ Public Class FormSendSms
 
         For Each ndcont As TreeNode In TVContact.Nodes
             ndcont.Checked = False
-
+            For Each ndcont2 As TreeNode In ndcont.Nodes
+                ndcont2.Checked = False
+            Next
         Next
+        SetGetExcelFileName = String.Empty
 
 
         LBAdditionalNB.Items.Clear()
@@ -648,8 +650,8 @@ Public Class FormSendSms
     Public Function InsertBatches(ByVal batchid As Integer) As Boolean
 
         ' Each number queued is appended as "(number)", e.g. "(961-3123456)(961-70111222)".
-        ' IndexOf on this string skips a number already queued from an earlier source in the same
-        ' batch.
+        ' Looking up the whole "(number)" entry skips a number already queued from an earlier source
+        ' in the same batch.
         Dim uniqID As String = String.Empty
         Dim unumID As String = String.Empty
         ' this string use to filter same number 
@@ -666,7 +668,7 @@ Public Class FormSendSms
                     For Each n2 As TreeNode In n.Nodes
                         If (n2.Checked = True) Then
                             unumID = GetNumberFromTreeNode(n2.Text)
-                            If (uniqID.IndexOf(unumID) = -1) Then
+                            If (uniqID.IndexOf("(" & unumID & ")") = -1) Then
 
                                 uniqID = uniqID & "(" & unumID & ")"
                                 objBatchRcvList.InsertBatchRcvList(batchid, n2.Name, -1, -1, -1)
@@ -685,7 +687,7 @@ Public Class FormSendSms
                     Dim contactsdt As New jalnerelds.MIRERA_ContactsDataTable
                     contactsdt = Contactstab.GetDataByGroupId(CInt(n.Name))
                     For Each cont As jalnerelds.MIRERA_ContactsRow In contactsdt.Rows
-                        If (uniqID.IndexOf(cont.ContactMobile) = -1) Then
+                        If (uniqID.IndexOf("(" & cont.ContactMobile & ")") = -1) Then
                             uniqID = uniqID & "(" & cont.ContactMobile & ")"
                             ObjbatchRecivers.InsertBatchReceivers(batchid, cont.ContactMobile, cont.ContactID)
                             tableadapterreport.InsertNew(batchid, cont.ContactMobile.Replace("-", ""))
@@ -698,7 +700,7 @@ Public Class FormSendSms
         For Each cont As TreeNode In TVContact.Nodes(0).Nodes
             If (cont.Checked = True) Then
                 unumID = GetNumberFromTreeNode(cont.Text)
-                If (uniqID.IndexOf(unumID) = -1) Then
+                If (uniqID.IndexOf("(" & unumID & ")") = -1) Then
 
                     uniqID = uniqID & "(" & unumID & ")"
                     objBatchRcvList.InsertBatchRcvList(batchid, CInt(cont.Name), -1, -1, -1)
@@ -714,7 +716,7 @@ Public Class FormSendSms
 
         For Each t As TreeNode In LBExcelNb.Nodes
             unumID = t.Text
-            If (uniqID.IndexOf(unumID) = -1) Then
+            If (uniqID.IndexOf("(" & unumID & ")") = -1) Then
 
                 uniqID = uniqID & "(" & unumID & ")"
                 ObjbatchRecivers.InsertBatchReceivers(batchid, t.Text, -1)
@@ -726,7 +728,7 @@ Public Class FormSendSms
         For i As Integer = 0 To (LBAdditionalNB.Items.Count - 1)
             Dim obrcvList As New mirera_BatchRcvListBLL
             LBAdditionalNB.Items(i).ToString()
-            If (uniqID.IndexOf(LBAdditionalNB.Items(i).ToString()) = -1) Then
+            If (uniqID.IndexOf("(" & LBAdditionalNB.Items(i).ToString() & ")") = -1) Then
                 uniqID = uniqID & "(" & LBAdditionalNB.Items(i).ToString() & ")"
                 obrcvList.InsertBatchRcvList(batchid, -1, -1, -1, LBAdditionalNB.Items(i).ToString())
                 ObjbatchRecivers.InsertBatchReceivers(batchid, LBAdditionalNB.Items(i).ToString(), -1)
@@ -753,7 +755,7 @@ Public Class FormSendSms
         ' this string use to filter same number 
         For i As Integer = 0 To (LBAdditionalNB.Items.Count - 1)
             LBAdditionalNB.Items(i).ToString()
-            If (uniqID.IndexOf(LBAdditionalNB.Items(i).ToString()) = -1) Then
+            If (uniqID.IndexOf("(" & LBAdditionalNB.Items(i).ToString() & ")") = -1) Then
                 uniqID = uniqID & "(" & LBAdditionalNB.Items(i).ToString() & ")"
                 maxrec = maxrec + 1
             End If
@@ -765,7 +767,7 @@ Public Class FormSendSms
                     Dim Contactstab As New jalnereldsTableAdapters.MIRERA_ContactsTableAdapter
 
                     For Each cont As jalnerelds.MIRERA_ContactsRow In Contactstab.GetDataByGroupId(CInt(n.Name)).Rows
-                        If (uniqID.IndexOf(cont.ContactMobile) = -1) Then
+                        If (uniqID.IndexOf("(" & cont.ContactMobile & ")") = -1) Then
                             uniqID = uniqID & "(" & cont.ContactMobile & ")"
                             maxrec = maxrec + 1
                         End If
@@ -775,7 +777,7 @@ Public Class FormSendSms
                     For Each n2 As TreeNode In n.Nodes
                         If (n2.Checked = True) Then
                             numId = GetNumberFromTreeNode(n2.Text)
-                            If (uniqID.IndexOf(numId) = -1) Then
+                            If (uniqID.IndexOf("(" & numId & ")") = -1) Then
                                 uniqID = uniqID & "(" & numId & ")"
                                 maxrec = maxrec + 1
                             End If
@@ -788,7 +790,7 @@ Public Class FormSendSms
         For Each cont As TreeNode In TVContact.Nodes(0).Nodes
             If (cont.Checked = True) Then
                 numId = GetNumberFromTreeNode(cont.Text)
-                If (uniqID.IndexOf(numId) = -1) Then
+                If (uniqID.IndexOf("(" & numId & ")") = -1) Then
                     uniqID = uniqID & "(" & numId & ")"
                     maxrec = maxrec + 1
                 End If
@@ -798,7 +800,7 @@ Public Class FormSendSms
 
         For Each t As TreeNode In LBExcelNb.Nodes
             numId = t.Text
-            If (uniqID.IndexOf(numId) = -1) Then
+            If (uniqID.IndexOf("(" & numId & ")") = -1) Then
                 uniqID = uniqID & "(" & numId & ")"
                 maxrec = maxrec + 1
             End If

@@ -192,8 +192,9 @@ Public Class MDIJALNEREL
     Public Function SendAutoReturn() As DialogResult
         Using send As New FormSendBatch
             send.batchidtosend = -1
-            Return send.ShowDialog()
+            SendAutoReturn = send.ShowDialog()
         End Using
+        SetOutboxCount()
     End Function
 
     ''' <summary>Shows the modal send window for the one batch just stored.</summary>
@@ -202,6 +203,7 @@ Public Class MDIJALNEREL
             send.batchidtosend = batchid
             send.ShowDialog()
         End Using
+        SetOutboxCount()
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
