@@ -190,21 +190,17 @@ Public Class MDIJALNEREL
 
     ''' <summary>Shows the modal send window for every pending batch; it answers Cancel (2) when it closes itself.</summary>
     Public Function SendAutoReturn() As DialogResult
+        Return SendByBatchId(-1)
+    End Function
+
+    ''' <summary>Shows the modal send window for the one batch just stored (all pending ones for -1), then recounts the outbox.</summary>
+    Public Function SendByBatchId(ByVal batchid As Integer) As DialogResult
         Using send As New FormSendBatch
-            send.batchidtosend = -1
-            SendAutoReturn = send.ShowDialog()
+            send.batchidtosend = batchid
+            SendByBatchId = send.ShowDialog()
         End Using
         SetOutboxCount()
     End Function
-
-    ''' <summary>Shows the modal send window for the one batch just stored.</summary>
-    Public Sub SendByBatchId(ByVal batchid As Integer)
-        Using send As New FormSendBatch
-            send.batchidtosend = batchid
-            send.ShowDialog()
-        End Using
-        SetOutboxCount()
-    End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
