@@ -19,20 +19,6 @@ Public Class PhoneBookTests
         Return main.MdiChildren.OfType(Of jalnerel.FormAddGroupsContacts).Single()
     End Function
 
-    ''' <summary>Answers the next file dialog the UI thread shows with the given file.</summary>
-    Private Shared Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal file As String)
-        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim form = CType(GetType(CommonDialog).GetField("form", flags).GetValue(dialog), Form)
-                                   If form Is Nothing OrElse Not form.Visible Then Exit Sub
-                                   timer.Stop()
-                                   CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
-                                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-                               End Sub
-        timer.Start()
-    End Sub
-
     ''' <summary>Clicks the row's first shown cell with the mouse button's messages, as the user does.</summary>
     Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal index As Integer)
         Dim cell = grid.GetCellDisplayRectangle(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, index, False)

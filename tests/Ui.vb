@@ -96,4 +96,18 @@ Public Module Ui
             Return shown
         End SyncLock
     End Function
+
+    ''' <summary>Answers the next file dialog the UI thread shows with the given file.</summary>
+    Public Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal file As String)
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim form = CType(GetType(CommonDialog).GetField("form", flags).GetValue(dialog), Form)
+                                   If form Is Nothing OrElse Not form.Visible Then Exit Sub
+                                   timer.Stop()
+                                   CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
+                                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
 End Module

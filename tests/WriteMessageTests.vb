@@ -70,8 +70,8 @@ Public Class WriteMessageTests
                            form.TextBoxUnknownContact.Text = number
                            form.ButtonAdditionalNB.PerformClick()
                        Next
-                       form.ofdExcel.FileName = book
-                       GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ofdExcel, {New ComponentModel.CancelEventArgs})
+                       AnswerFileDialog(form.ofdExcel, book)
+                       form.ButtonGetExcel.PerformClick()
                        Assert.Equal({"961-70222444", "961-3123456", "33-5551234"}, form.LBExcelNb.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
                        Assert.Equal("Erro in line:" & Environment.NewLine & " 3", form.LabelExcelError.Text)
                        form.TextBoxMessegeBody.Text = New String("a"c, 161)
