@@ -71,8 +71,11 @@ Public Class ClassSynchronize
             If cont.Rows.Count > 0 Then
                 For Each cr In cont
                     ContsDs = contro.getcontactbyId(CInt(cr("linkidcontact").ToString()))
-                    ' Each link row must resolve to a contact. An empty result throws here and
-                    ' ends this group without the count update.
+                    ' A link row whose contact no longer exists is skipped, so the remaining
+                    ' members still load and the group still gets its count update.
+                    If ContsDs.Rows.Count = 0 Then
+                        Continue For
+                    End If
                     Dim crc As mourseds.MIRERA_ContactsRow = ContsDs(0)
                     Dim idcontact As String = crc.ContactID
                     ' First name "A", last name "B" and mobile "123" give "A B<123>".
@@ -265,13 +268,11 @@ Public Class ClassSynchronize
             myds.Tables.Add(conapp.Adapter.GetDataByAllData)
 
             mywebservice.UpdatePhoneBook(myds, sessionLogId, encrip)
-        Catch ex As Exception
-
-        Finally
-            ' Raised on success and on failure, so the caller is always told the
-            ' synchronisation has ended.
+            ' Raised when the synchronisation has ended well. A failure is thrown on to the
+            ' caller instead, which gets it from EndInvoke.
             changeVisibility()
-
+        Catch ex As Exception
+            Throw
         End Try
 
     End Sub
