@@ -122,6 +122,8 @@ Public Class WriteMessageTests
                    Assert.Equal({"0 Receivers Not Available", "Invalid Number"}, Ui.Messages)
                    Assert.Equal({"961-70111333"}, form.LBAdditionalNB.Items.Cast(Of String))
                    form.TVGroups.Nodes(0).Nodes(0).Checked = True
+                   form.TextBoxMessegeBody.Text = "C:\run"
+                   Assert.Equal("7", form.LabelCounter.Text)
                    form.RBUnicode.Checked = True
                    form.TextBoxMessegeBody.Text = New String("ب"c, 70)
                    Assert.Equal("1", form.LabelMessageNB.Text)

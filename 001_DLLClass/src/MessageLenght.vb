@@ -6,11 +6,9 @@ Public Class MessageLenght
     Public Shared Function CalculateMessageLenght(ByVal MessageBody As String) As Integer
         Dim temp As String = MessageBody
 
-        ' Escape writes each carriage return as the text \r, so removing that text and unescaping
-        ' drops carriage returns from the count.
-        Dim ESCAPE_VARIABLES = System.Text.RegularExpressions.Regex.Escape(temp)
+        ' Carriage returns are dropped from the count.
         Dim length = temp.Length
-        Dim length2 As Integer = System.Text.RegularExpressions.Regex.Unescape(ESCAPE_VARIABLES.Replace("\r", "")).Length
+        Dim length2 As Integer = temp.Replace(vbCr, String.Empty).Length
 
         'Just to this manipulation to account for double characters
         Dim length3 = temp.Replace("~", "").Replace("\", "").Replace("]", "").Replace("[", "").Replace("{", "").Replace("}", "").Replace("|", "").Replace("^", "")
