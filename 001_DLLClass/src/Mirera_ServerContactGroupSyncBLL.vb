@@ -18,14 +18,19 @@ Public Class Mirera_ServerContactGroupSyncBLL
 
     <System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.[Insert], True)> _
     Public Function insertServerGroup(ByVal table As DataTable) As Integer
-        ' The Try wraps the whole loop. The first failing row ends it, earlier rows stay inserted,
-        ' later rows are skipped, and the caller still gets 1.
-        Try
-            For Each row As DataRow In table.Rows
+        ' Each row is inserted on its own. A failing row does not stop the later rows,
+        ' and the first error is raised once the loop has finished.
+        Dim firstError As Exception = Nothing
+        For Each row As DataRow In table.Rows
+            Try
                 adapter.Insert(row.Item(0).ToString, row.Item(1).ToString, row.Item(2).ToString)
-            Next
-        Catch e As Exception
-        End Try
+            Catch e As Exception
+                If firstError Is Nothing Then firstError = e
+            End Try
+        Next
+        If firstError IsNot Nothing Then
+            Throw New Exception("One or more group rows could not be inserted.", firstError)
+        End If
         Return 1
     End Function
 
