@@ -35,7 +35,7 @@ Public Class mirera_contact
     ''' </summary>
     <System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.[Select])> _
     Public Function insertcontact(ByVal ContactFName As String, ByVal ContactMiddleName As String, ByVal ContactLName As String, ByVal ContactBirthday As String, ByVal ContactTitle As String, ByVal ContactNickName As String, ByVal ContactCompany As String, ByVal CantactDepartment As String, ByVal ContactJobTitle As Integer, ByVal ContactPhone As String, ByVal ContactMobile As String, ByVal ContactFax As String, ByVal ContactEmail As String, ByVal ContactArea As String, ByVal ContactCity As String, ByVal ContactPOBox As String, ByVal LinkCountry As Nullable(Of Integer), ByVal LinkUser As Nullable(Of Integer), ByVal LinkOperator As Nullable(Of Integer), ByVal IsCreator As Boolean) As Integer
-        Adapter.InsertContact(ContactFName, ContactMiddleName, ContactLName, ContactBirthday, ContactTitle, ContactNickName, ContactCompany, CantactDepartment, ContactJobTitle, ContactPhone, ContactMobile, ContactFax, ContactEmail, ContactArea, ContactCity, ContactPOBox, LinkCountry, LinkUser, LinkOperator, IsCreator)
+        Return Adapter.InsertContact(ContactFName, ContactMiddleName, ContactLName, ContactBirthday, ContactTitle, ContactNickName, ContactCompany, CantactDepartment, ContactJobTitle, ContactPhone, ContactMobile, ContactFax, ContactEmail, ContactArea, ContactCity, ContactPOBox, LinkCountry, LinkUser, LinkOperator, IsCreator)
 
     End Function
     ''' <summary>
