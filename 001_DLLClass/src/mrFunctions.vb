@@ -3,7 +3,7 @@ Imports System.Web
 Public Class mrFunctions
     Public Function NumberIsValid(ByVal CountryCode As Integer, ByVal Number As String) As String
         Dim Result As String = "-1"
-        Number = Number.Replace("-0", "").Replace("-", "").Replace(" ", "").Replace("/", "").Replace("\", "").Replace("(", "").Replace(")", "")
+        Number = Number.Replace("-", "").Replace(" ", "").Replace("/", "").Replace("\", "").Replace("(", "").Replace(")", "")
 
         If Not IsNumeric(Number) Then Return Result
 
