@@ -10,7 +10,7 @@ Public Class Encrypt
         DES.Mode = CipherMode.ECB
 
         Dim DESEncrypter As ICryptoTransform = DES.CreateEncryptor
-        Dim Buffer() As Byte = ASCIIEncoding.ASCII.GetBytes(sIn)
+        Dim Buffer() As Byte = Encoding.UTF8.GetBytes(sIn)
         Return Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
     End Function
 #Region " ScrambleKey "
@@ -38,7 +38,7 @@ Public Class Encrypt
             DES.Mode = CipherMode.ECB
             Dim DESDecrypter As ICryptoTransform = DES.CreateDecryptor
             Dim Buffer() As Byte = Convert.FromBase64String(sOut)
-            Return ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+            Return Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
         Catch ex As Exception
             Return String.Empty
         End Try
