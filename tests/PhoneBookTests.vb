@@ -76,6 +76,8 @@ Public Class PhoneBookTests
                    book.TextBoxLName.Text = "Haddad"
                    book.cbcountryname.SelectedValue = 1
                    book.TextBoxMobile.Text = "3123456"
+                   book.TextBoxBirthday.Text = "01021990"
+                   book.TextBoxPOBox.Text = "PO 12"
                    book.DGVGroupsForContacts.Rows(0).Cells(0).Value = True
                    book.ButtonSaveContact.PerformClick()
                    book.ButtonAddnewContact.PerformClick()
@@ -97,7 +99,11 @@ Public Class PhoneBookTests
                    book.ButtonCancel.PerformClick()
                    Assert.False(book.PanelAddGroup.Visible)
 
-                   ' Maya edited: her last name and her groups (none now); Rami deleted.
+                   ' Maya edited after Rami was opened: her last name and her groups (none now),
+                   ' none of Rami's fields; Rami deleted.
+                   book.TabControl1.SelectedTab = book.TabPageContacts
+                   book.DGVAllContacts.CurrentCell = Row(book.DGVAllContacts, "Rami").Cells(1)
+                   book.ButtonEditContact.PerformClick()
                    book.TabControl1.SelectedTab = book.TabPageContacts
                    book.DGVAllContacts.CurrentCell = Row(book.DGVAllContacts, "Maya").Cells(1)
                    book.ButtonEditContact.PerformClick()
@@ -109,6 +115,7 @@ Public Class PhoneBookTests
                    book.DGVAllContacts.CurrentCell = Row(book.DGVAllContacts, "Rami").Cells(1)
                    book.ButtonDeleteContact.PerformClick()
                    Assert.Equal({"Nassar"}, Cells(book.DGVAllContacts, "ContactLNameDataGridViewTextBoxColumn"))
+                   Assert.Equal({"Maya  "}, Values(contacts.GetData(), "ContactFName", "ContactBirthday", "ContactPOBox"))
                    Assert.Empty(links.Getcontactgroup(1))
 
                    ' Two contacts from a workbook, into the group and a new one.
@@ -190,6 +197,10 @@ Public Class PhoneBookTests
                        book.ButtonDelete.PerformClick()
                    Next
                    Assert.Empty(book.LBAllGroup.Items)
+                   ' A name saved now is a new group.
+                   book.TextBoxAddGroup.Text = "New"
+                   book.ButtonSaveGroup.PerformClick()
+                   Assert.Equal({"New"}, book.LBAllGroup.Items.Cast(Of DataRowView).Select(Function(g) CStr(g("groupname"))))
                    book.Close()
                End Sub)
         Assert.Equal({"1 501"}, Values(New jalnerel.jalnereldsTableAdapters.DeletedcontactTableAdapter().GetData(), "Deletecontactid", "Serverid"))

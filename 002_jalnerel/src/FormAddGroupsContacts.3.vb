@@ -20,6 +20,7 @@ Partial Public Class FormAddGroupsContacts
             PanelAddGroup.Visible = True
         Else
             TextBoxAddGroup.Text = String.Empty
+            SetGroupid = -1
             ' This refills the same four tables as the branch above, using -1 in place of a group
             ' id.
             MIRERA_ContactsTableAdapter.FillByGroupId(Jalnerelds1.MIRERA_Contacts, -1)
@@ -85,6 +86,8 @@ Partial Public Class FormAddGroupsContacts
             MessageBox.Show("No contact Select for Edit", "Jalnerel.com")
             Exit Sub
         End If
+        ' Every field is emptied first, so a field this contact leaves null shows empty.
+        ClearContactField()
         ' The first column of the row holding the first selected cell is taken as the contact id.
         SetContactid = DGVAllContacts.Rows(DGVAllContacts.SelectedCells(0).RowIndex).Cells(0).Value
 
@@ -357,6 +360,7 @@ Partial Public Class FormAddGroupsContacts
         TextBoxMobile.Text = String.Empty
         TextBoxCompany.Text = String.Empty
         TextBoxDepartment.Text = String.Empty
+        TextBoxPOBox.Text = String.Empty
         ' New contacts start with this call code.
         TextBoxcountrycallcode.Text = "961"
         For Each dr As DataGridViewRow In DGVGroupsForContacts.Rows
@@ -392,7 +396,7 @@ Partial Public Class FormAddGroupsContacts
             cgdt = cggrouptable.GetDataBygroupidWithServerId(LBAllGroup.SelectedValue)
             Dim deleteddetail As New jalnereldsTableAdapters.DeletedContactGroupTableAdapter
             For Each cgrow As jalnerelds.contactgroupRow In cgdt.Rows
-                deleteddetail.InsertQuery(cgrow.Item("servercontactgroupid"), cggrouptable.Getcontactgroup(LBAllGroup.SelectedValue)(0).idcontactgroup)
+                deleteddetail.InsertQuery(cgrow.Item("servercontactgroupid"), cgrow.idcontactgroup)
             Next
             cggrouptable.DeleteByGroup(LBAllGroup.SelectedValue)
             Dim grptable As New jalnerel.jalnereldsTableAdapters.grouptableTableAdapter
