@@ -135,7 +135,7 @@ Public Class FormMessagesHistory
             ' otherwise.
             Me.DGVMessageHistory.ContextMenuStrip = CMSBatchGrid
 
-            Me.DGVMessageHistory.ContextMenuStrip.Show(Me.DGVMessageHistory, New Point(Me.DGVMessageHistory.Left, e.Y))
+            Me.DGVMessageHistory.ContextMenuStrip.Show(Me.DGVMessageHistory, Me.DGVMessageHistory.PointToClient(Cursor.Position))
             Me.DGVMessageHistory.ContextMenuStrip = Nothing
 
         End If
@@ -154,6 +154,7 @@ Public Class FormMessagesHistory
     End Sub
 
     Private Sub ButtonRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRefresh.Click
+        Dim refreshFailed As Boolean = False
 
         Try
 
@@ -171,7 +172,8 @@ Public Class FormMessagesHistory
                     DRTable = adapterDR.GetDataybatchIdNonDelivered(RRR.BatchId)
 
                 Catch ex As Exception
-
+                    refreshFailed = True
+                    Continue For
                 End Try
                 Dim dtDRStatus As New DataTable
                 numbers = String.Empty
@@ -191,7 +193,7 @@ Public Class FormMessagesHistory
 
 
                 Catch ex As Exception
-
+                    refreshFailed = True
                 End Try
 
                 For Each Row As DataRow In dtDRStatus.Rows
@@ -204,16 +206,19 @@ Public Class FormMessagesHistory
                             adapterDR.UpdateStatus(Row.Item(2).ToString, Nothing, RRR.ServerBatchId, Row.Item(0).ToString)
                         End If
                     Catch ex As Exception
-
+                        refreshFailed = True
                     End Try
                 Next
             Next
         Catch ex As Exception
-
+            refreshFailed = True
         End Try
         ' This sits outside the outer Try, so the visible reports reload even when the refresh
         ' fails. It uses the last selected batch, or -1 if none was chosen.
         Me.DeliveryReportTableAdapter.FillByBatchId(Me.Jalnerelds.DeliveryReport, SetGetBatchid)
+        If refreshFailed Then
+            MessageBox.Show("delivery reports could not be fully refreshed", "Jalnerel.com", MessageBoxButtons.OK)
+        End If
 
     End Sub
 
