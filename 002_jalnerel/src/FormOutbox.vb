@@ -83,25 +83,25 @@ Public Class FormOutbox
             Try
                 Me.BatchRcvListAdditionalNbTableAdapter.FillForAdditionalNumber(Me.Jalnerelds.BatchRcvListAdditionalNb, SelectedRow.Cells(0).Value)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
                 Me.BatchRcvListUploadFileTableAdapter.FillforUploadFile(Me.Jalnerelds.BatchRcvListUploadFile, SelectedRow.Cells(0).Value)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
 
                 Me.GrouptableByBatchTableAdapter.FillgourpBybatchid(Me.Jalnerelds.grouptableByBatch, SelectedRow.Cells(0).Value)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
 
                 Me.MIRERA_ContactsFullNameBybatchTableAdapter.FillcontactbyBatchID(Me.Jalnerelds.MIRERA_ContactsFullNameBybatch, SelectedRow.Cells(0).Value)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
             MessageBox.Show("you should Select your Message history To fill", "Jalnerel.com", MessageBoxButtons.OK)
@@ -117,9 +117,8 @@ Public Class FormOutbox
         If e.Button = Windows.Forms.MouseButtons.Right AndAlso e.RowIndex >= 0 Then
             DGVMessageHistory.Rows(e.RowIndex).Selected = True
             DGVMessageHistory.ContextMenuStrip = CMSBatchGrid
-            ' The menu's y position is row height times row index, e.g. 22 px rows and row 3 give
-            ' y = 66.
-            DGVMessageHistory.ContextMenuStrip.Show(DGVMessageHistory, New Drawing.Point(DGVMessageHistory.Left, DGVMessageHistory.Rows(e.RowIndex).Height * e.RowIndex))
+            ' The menu opens at the mouse position, in the grid's own coordinates.
+            DGVMessageHistory.ContextMenuStrip.Show(DGVMessageHistory, DGVMessageHistory.PointToClient(Control.MousePosition))
             ' Cleared right after showing so the grid never pops the menu itself, only here on a
             ' right-click over a real row.
             DGVMessageHistory.ContextMenuStrip = Nothing
