@@ -167,6 +167,7 @@ Public Class FormSendBatch
                 Exit Sub
             End If
         Catch ex As Exception
+            MessageBox.Show("Error on connection with the server", "Jalnerel.com")
             Me.Close()
             Exit Sub
         End Try
@@ -204,6 +205,7 @@ Public Class FormSendBatch
                 Exit Sub
             End If
         Catch ex As Exception
+            MessageBox.Show("Error on connection with the server", "Jalnerel.com")
             Me.Close()
             Exit Sub
         End Try
@@ -259,7 +261,7 @@ Public Class FormSendBatch
                 ' This moves the send date back by GMT hours, converted to minutes. For example,
                 ' GMT 3 turns 14:00 into 11:00, and GMT 5.5 subtracts 330 minutes.
                 d = DateAdd(DateInterval.Minute, Convert.ToDouble(-row.GMT * 60), d)
-                Dim returnAfterSend As Int32 = jalnerelWS.sendSMS(SessionLogin, row.MessageBody, CStr(row.ReceiverCount), d, sender, row.BatchType, CStr(IIf(row.SenderID Is DBNull.Value, "", row.SenderID)))
+                Dim returnAfterSend As Int32 = jalnerelWS.sendSMS(SessionLogin, row.MessageBody, CStr(row.ReceiverCount), d, sender, row.BatchType, If(row.IsSenderIDNull(), "", row.SenderID))
 
                 ' A positive result is the server's id for the batch and is stored in the delivery
                 ' report. -2 and -3 only show a message. Any other value is neither counted nor
@@ -358,15 +360,10 @@ Public Class FormSendBatch
     End Sub
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
-            TextBox1.Text = String.Empty
+            Invoke(New del(AddressOf ClearLog), "")
             If Not jalnerelWS.isAlive(SetSessionLogIN) Then
-                MessageBox.Show("Session time out", "Jalnerel.com")
-                MDIJALNEREL.setsenderid = Nothing
-                MDIJALNEREL.SetSessionLogIN = String.Empty
-                MDIJALNEREL.GETSETUserStatus = False
-                MDIJALNEREL.SetBalance = 0
-                MDIJALNEREL.SetUser = "No user Logged In"
-                MDIJALNEREL.ChangeStatus = "OFFLINE"
+                Invoke(New del(AddressOf SessionTimedOut), "")
+                Invoke(New del(AddressOf EnableButtons), "")
                 ' CancelAsync only sets CancellationPending, and the Exit Sub that follows is what
                 ' ends the work.
                 BackgroundWorker1.CancelAsync()
@@ -409,13 +406,16 @@ Public Class FormSendBatch
                 Invoke(dDel, "")
 
             Catch ex As Exception
-                ' On this path AfterSend is not reached, so Cancel stays disabled.
+                ' AfterSend also runs on this path, so Cancel is enabled again.
                 MessageBox.Show(ex.Message, "Jalnerel.com")
+                Invoke(New del(AddressOf AfterSend), "")
 
             End Try
 
         Catch ex As Exception
-            ' Failures outside the send loop end the work without a message.
+            ' Failures outside the send loop show a message and enable the buttons again.
+            MessageBox.Show(ex.Message, "Jalnerel.com")
+            Invoke(New del(AddressOf EnableButtons), "")
             BackgroundWorker1.CancelAsync()
 
         End Try
@@ -467,6 +467,25 @@ Public Class FormSendBatch
         ButtonCancel.Enabled = True
         ' The balance is refreshed once, after all batches.
         MDIJALNEREL.SetBalance = jalnerelWS.getBalance(MDIJALNEREL.SetSessionLogIN)
+    End Sub
+
+    Private Sub ClearLog(ByVal s As String)
+        TextBox1.Text = String.Empty
+    End Sub
+
+    Private Sub SessionTimedOut(ByVal s As String)
+        MessageBox.Show("Session time out", "Jalnerel.com")
+        MDIJALNEREL.setsenderid = Nothing
+        MDIJALNEREL.SetSessionLogIN = String.Empty
+        MDIJALNEREL.GETSETUserStatus = False
+        MDIJALNEREL.SetBalance = 0
+        MDIJALNEREL.SetUser = "No user Logged In"
+        MDIJALNEREL.ChangeStatus = "OFFLINE"
+    End Sub
+
+    Private Sub EnableButtons(ByVal s As String)
+        ButtonSend.Enabled = True
+        ButtonCancel.Enabled = True
     End Sub
 
 End Class
