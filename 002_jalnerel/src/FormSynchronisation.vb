@@ -19,7 +19,7 @@ Public Class FormSynchronisation
             If MDIJALNEREL.SetSessionLogIN = vbNullString Then
                 MessageBox.Show("You Should Log In First", "Jalnerel.com")
             ElseIf jalnerelWs.isAlive(MDIJALNEREL.SetSessionLogIN) = True Then
-                Dim q As Net.WebClient = New Net.WebClient
+                Using q As Net.WebClient = New Net.WebClient
                 Dim dateDebut As DateTime = DateTime.Now
                 Dim dataT As Byte() = q.DownloadData(jalnerelWs.Url)
                 Dim dateFin As DateTime = DateTime.Now
@@ -56,9 +56,10 @@ Public Class FormSynchronisation
                     ' right away is not missed.
                     AddHandler c.PbSynchVisibility, AddressOf PbVisibleFinal
                     ' The call returns at once; the UI stays locked until PbSynchVisibility is
-                    ' raised.
+                    ' raised, or until nn reports a failure.
                     synchronizeDel.BeginInvoke(b, MDIJALNEREL.SetSessionLogIN, AddressOf nn, synchronizeDel)
                 End If
+                End Using
             End If
 
         Catch ex As Exception
@@ -68,7 +69,20 @@ Public Class FormSynchronisation
         End Try
     End Sub
     Private Sub nn(ByVal ia As IAsyncResult)
-
+        Try
+            CType(ia.AsyncState, delSyn).EndInvoke(ia)
+        Catch ex As Exception
+            Me.BeginInvoke(New delSynFailed(AddressOf SynFailed), ex.Message)
+        End Try
+    End Sub
+    Private Delegate Sub delSynFailed(ByVal message As String)
+    Private Sub SynFailed(ByVal message As String)
+        Me.Enabled = True
+        MDIJALNEREL.MenuStrip1.Enabled = True
+        MDIJALNEREL.ToolStrip1.Enabled = True
+        PBSynchronization.Visible = False
+        LabelSynchronAlert.Visible = False
+        MessageBox.Show(message, "Jalnerel.com")
     End Sub
     ''' <summary>
     ''' The event can arrive on the worker thread, so the control updates are marshalled onto the UI
