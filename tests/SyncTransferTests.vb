@@ -152,6 +152,7 @@ Public Class SyncTransferTests
         Assert.Equal({"Balance not Available!!"}, Transfer("demo", "demo", "friend", "101"))
         Assert.Equal({"User not exist to continue your transfer..."}, Transfer("demo", "demo", "nobody", "5"))
         Assert.Equal({"Transfer is only permited for default group"}, Transfer("demo", "demo", "newcomer", "5"))
+        Assert.StartsWith("Transfer could not be completed: ", Transfer("demo", "demo", "friend", "99999999999").Single())
         Assert.Equal(100, ws.getBalance(gateway.LogIn("demo")))
         Assert.Empty(Transfers().Rows)
     End Sub

@@ -10,7 +10,13 @@ Public Class FormTransferBalance
         If (TextBoxUserName.Text <> String.Empty And TextBoxPassword.Text <> String.Empty And TextBoxUserInfo.Text <> String.Empty And TextBoxBalance.Text <> String.Empty) Then
             ' The lookup kind passed on is 1 for user name, 2 for e-mail and 3 for mobile number.
             ' Integer.Parse throws on an amount that overflows Integer.
-            Dim result As Integer = New DLLClass.ClassTransferItem().TranseferBalance(TextBoxUserName.Text, TextBoxPassword.Text, TextBoxUserInfo.Text, IIf(RadioButtonUserName.Checked = True, 1, IIf(RadioButtonEmail.Checked, 2, 3)), Integer.Parse(TextBoxBalance.Text))
+            Dim result As Integer
+            Try
+                result = New DLLClass.ClassTransferItem().TranseferBalance(TextBoxUserName.Text, TextBoxPassword.Text, TextBoxUserInfo.Text, IIf(RadioButtonUserName.Checked = True, 1, IIf(RadioButtonEmail.Checked, 2, 3)), Integer.Parse(TextBoxBalance.Text))
+            Catch ex As Exception
+                MessageBox.Show("Transfer could not be completed: " & ex.Message, "Jalnerel.com")
+                Return
+            End Try
             ' Only -1 to -4 are failures; any other result counts as a success.
             If (result = -1) Then
                 MessageBox.Show("UserName or password not correct", "Jalnerel.com")
