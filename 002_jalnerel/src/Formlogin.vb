@@ -28,7 +28,7 @@ Public Class Formlogin
 
         Try
 
-            If Buttonlogin.Text = "Connect" Or Buttonlogin.Text = "Log In" Then
+            If Buttonlogin.Text = "Connect" Then
 
                 ReturnUserLogin = newlogin.LogInV(TextBoxusername.Text, TextBoxPassword.Text, "2.1.2.2")
 
@@ -100,6 +100,17 @@ Public Class Formlogin
             'conection with server problem
         Catch ex As Exception
 
+            'return to the logged out state
+            MDIJALNEREL.setsenderid = Nothing
+            Buttonlogin.Text = "Connect"
+            sessionid = Nothing
+            MDIJALNEREL.SetSessionLogIN = String.Empty
+            MDIJALNEREL.GETSETUserStatus = False
+            MDIJALNEREL.SetBalance = 0
+            MDIJALNEREL.SetUser = "No user Logged In"
+            MDIJALNEREL.ChangeStatus = "OFFLINE"
+            PanelLogIn.Visible = True
+
             MessageBox.Show("The Connection with server is not available", "Jalnerel.com", MessageBoxButtons.OK)
 
         End Try
@@ -114,6 +125,7 @@ Public Class Formlogin
 
     Private Sub Formlogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        Me.Buttonlogin.Text = "Connect"
         If Not MDIJALNEREL.SetSessionLogIN = Nothing Then
             If newlogin.isAlive(MDIJALNEREL.SetSessionLogIN) Then
                 Me.PanelLogIn.Visible = False
