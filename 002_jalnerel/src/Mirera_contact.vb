@@ -42,7 +42,7 @@ Public Class mirera_contact
          ByVal ContactCompany As String, ByVal CantactDepartment As String, ByVal ContactJobTitle As Integer, ByVal ContactPhone As String, ByVal ContactMobile As String, ByVal ContactFax As String, _
          ByVal ContactEmail As String, ByVal ContactArea As String, ByVal ContactCity As String, ByVal ContactPOBox As String, ByVal LinkCountry As Integer?, ByVal LinkUser As Integer?, ByVal LinkOperator As Integer?, ByVal IsCreator As Boolean _
          ) As Integer
-        Adapter.InsertContact(ContactFName, ContactMiddleName, ContactLName, ContactBirthday, ContactTitle, ContactNickName, _
+        Return Adapter.InsertContact(ContactFName, ContactMiddleName, ContactLName, ContactBirthday, ContactTitle, ContactNickName, _
          ContactCompany, CantactDepartment, ContactJobTitle, ContactPhone, ContactMobile, ContactFax, _
          ContactEmail, ContactArea, ContactCity, ContactPOBox, LinkCountry, LinkUser, LinkOperator, IsCreator)
     End Function
