@@ -90,29 +90,32 @@ Public Class FormMessagesHistory
             Try
                 Me.BatchRcvListAdditionalNbTableAdapter.FillForAdditionalNumber(Me.Jalnerelds.BatchRcvListAdditionalNb, selectedRow.Cells(0).Value)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
                 Me.BatchRcvListUploadFileTableAdapter.FillforUploadFile(Me.Jalnerelds.BatchRcvListUploadFile, selectedRow.Cells(0).Value)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
 
                 Me.GrouptableByBatchTableAdapter.FillgourpBybatchid(Me.Jalnerelds.grouptableByBatch, selectedRow.Cells(0).Value)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
                 Me.MIRERA_ContactsFullNameBybatchTableAdapter.FillcontactbyBatchID(Me.Jalnerelds.MIRERA_ContactsFullNameBybatch, selectedRow.Cells(0).Value)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
                 Me.DeliveryReportTableAdapter.FillByBatchId(Me.Jalnerelds.DeliveryReport, selectedRow.Cells(0).Value)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Jalnerel.com", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
 
