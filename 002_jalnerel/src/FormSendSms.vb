@@ -327,9 +327,9 @@ Public Class FormSendSms
             strtempMessege = strtempMessege & Clipboard.GetText()
         End If
         If RBLatin.Checked Then
-            ' Escaping, dropping "\r" and unescaping removes carriage returns but keeps line
-            ' feeds, so a CR LF pair counts as one character.
-            strtempMessege = System.Text.RegularExpressions.Regex.Unescape(System.Text.RegularExpressions.Regex.Escape(strtempMessege).Replace("\r", ""))
+            ' Carriage returns are removed but line feeds kept, so a CR LF pair counts as one
+            ' character.
+            strtempMessege = strtempMessege.Replace(vbCr, String.Empty)
 
             ' Each of ~ ^ | { } [ ] \ is doubled so it counts twice in the check below, e.g.
             ' "a{b}" measures 6. The text actually pasted is still the raw clipboard text.
