@@ -18,7 +18,7 @@ Public Class FormCustomMessage
         End Set
     End Property
 
-    Private Sub nn(ByVal ia As IAsyncResult)
+    Private Sub GroupsLoaded(ByVal ia As IAsyncResult)
 
     End Sub
 
@@ -33,7 +33,7 @@ Public Class FormCustomMessage
         AddHandler [myclass].setcontactrow, AddressOf AsynSetGroupContact
         AddHandler [myclass].SetNewGroup, AddressOf AsynSetnewGroup
         AddHandler [myclass].updategroupcount, AddressOf AsynchUpdateGroup
-        d.BeginInvoke(AddressOf nn, d)
+        d.BeginInvoke(AddressOf GroupsLoaded, d)
     End Sub
 
     Private Sub UpGroupNode(ByVal GroupName As String, ByVal groupid As String)

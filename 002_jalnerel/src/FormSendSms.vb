@@ -97,7 +97,7 @@ Public Class FormSendSms
     End Sub
 
 
-    Private Sub nn(ByVal ia As IAsyncResult)
+    Private Sub GroupsLoaded(ByVal ia As IAsyncResult)
         ' Runs on the pool thread when setgroup completes, not on the UI thread.
         Me.Isloading = False
 
@@ -112,9 +112,9 @@ Public Class FormSendSms
         AddHandler classsyc.SetNewGroup, AddressOf AsynSetnewGroup
         AddHandler classsyc.updategroupcount, AddressOf AsynchUpdateGroup
 
-        ' setgroup runs on a pool thread. Its events reach the UI thread through Me.Invoke, and nn
-        ' runs when it finishes.
-        delgroups.BeginInvoke(AddressOf nn, delgroups)
+        ' setgroup runs on a pool thread. Its events reach the UI thread through Me.Invoke, and
+        ' GroupsLoaded runs when it finishes.
+        delgroups.BeginInvoke(AddressOf GroupsLoaded, delgroups)
 
     End Sub
     Private Delegate Sub delSetGroupItem(ByVal groupItem As String, ByVal groupid As String)

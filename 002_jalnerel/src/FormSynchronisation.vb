@@ -12,16 +12,16 @@ Public Class FormSynchronisation
     ''' thread-pool thread.
     ''' </summary>
     Private Delegate Sub delSyn(ByVal b As Boolean, ByVal sessionLodid As String)
-    Private Sub GlassButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSynchronization.Click
+    Private Sub ButtonSynchronization_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSynchronization.Click
         Try
 
             ' The login check must come before isAlive, which is sent the session value.
             If MDIJALNEREL.SetSessionLogIN = vbNullString Then
                 MessageBox.Show("You Should Log In First", "Jalnerel.com")
             ElseIf jalnerelWs.isAlive(MDIJALNEREL.SetSessionLogIN) = True Then
-                Using q As Net.WebClient = New Net.WebClient
+                Using client As Net.WebClient = New Net.WebClient
                 Dim dateDebut As DateTime = DateTime.Now
-                Dim dataT As Byte() = q.DownloadData(jalnerelWs.Url)
+                Dim dataT As Byte() = client.DownloadData(jalnerelWs.Url)
                 Dim dateFin As DateTime = DateTime.Now
                 Dim DebitBp As Decimal
                 ' Bits divided by seconds, then by 1000, gives kbps; for example, 50,000 bytes in
@@ -29,8 +29,8 @@ Public Class FormSynchronisation
                 ' infinite, the Decimal conversion throws, and the Catch shows the message.
                 DebitBp = ((dataT.Length * 8) / (dateFin - dateDebut).TotalSeconds / 1000)
                 Dim res As String = FormatNumber(DebitBp, 2).ToString & "kbps"
-                Dim hh = MessageBox.Show("Your internet Connetion Speed is:" & res & ControlChars.NewLine & "Synchronization with server may take some time..." & ControlChars.NewLine & "Are you sure you want to synchronize date with the server.", "Jalnerel.com", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If hh = MsgBoxResult.Yes Then
+                Dim answer = MessageBox.Show("Your internet Connetion Speed is:" & res & ControlChars.NewLine & "Synchronization with server may take some time..." & ControlChars.NewLine & "Are you sure you want to synchronize date with the server.", "Jalnerel.com", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                If answer = MsgBoxResult.Yes Then
                     ' Other MDI children are closed so nothing else edits the phone book while the
                     ' sync runs; this form is kept by matching its name.
                     For Each f As Form In MDIJALNEREL.MdiChildren
@@ -56,8 +56,8 @@ Public Class FormSynchronisation
                     ' right away is not missed.
                     AddHandler c.PbSynchVisibility, AddressOf PbVisibleFinal
                     ' The call returns at once; the UI stays locked until PbSynchVisibility is
-                    ' raised, or until nn reports a failure.
-                    synchronizeDel.BeginInvoke(b, MDIJALNEREL.SetSessionLogIN, AddressOf nn, synchronizeDel)
+                    ' raised, or until SynchronisationEnded reports a failure.
+                    synchronizeDel.BeginInvoke(b, MDIJALNEREL.SetSessionLogIN, AddressOf SynchronisationEnded, synchronizeDel)
                 End If
                 End Using
             End If
@@ -68,7 +68,7 @@ Public Class FormSynchronisation
 
         End Try
     End Sub
-    Private Sub nn(ByVal ia As IAsyncResult)
+    Private Sub SynchronisationEnded(ByVal ia As IAsyncResult)
         Try
             CType(ia.AsyncState, delSyn).EndInvoke(ia)
         Catch ex As Exception
@@ -89,8 +89,8 @@ Public Class FormSynchronisation
     ''' thread.
     ''' </summary>
     Private Sub PbVisibleFinal()
-        Dim bjkb As New DelDoSynch(AddressOf pbVisible)
-        Me.BeginInvoke(bjkb)
+        Dim showFinished As New DelDoSynch(AddressOf pbVisible)
+        Me.BeginInvoke(showFinished)
 
     End Sub
 
