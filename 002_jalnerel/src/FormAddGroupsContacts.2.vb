@@ -108,12 +108,12 @@ Partial Public Class FormAddGroupsContacts
         MIRERA_ContactsTableAdapter.FillByNotInGroup(Jalnerelds.MIRERA_Contacts, -1)
         PanelAddGroup.Visible = True
         TextBoxAddGroup.Text = String.Empty
-        ' -1 marks the panel as working on a new group. GlassButton1_Click stores the selected
+        ' -1 marks the panel as working on a new group. ButtonEdit_Click stores the selected
         ' group's id instead.
         SetGroupid() = -1
     End Sub
 
-    Private Sub GlassButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEdit.Click
+    Private Sub ButtonEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEdit.Click
         ' Without a selection, SelectedValue is Nothing and the fills below have no group to load.
         If LBAllGroup.SelectedItem Is Nothing Then Exit Sub
 

@@ -112,7 +112,7 @@ Public Class FormCustomMessage
             CursorPosition = CursorPosition + 5
         End If
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLastName.Click
+    Private Sub ButtonLastName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLastName.Click
         Dim str As String = TextBoxMessegeBody.Text
         If DLLClass.MessageLenght.CalculateMessageLenght(str) < 970 Then
             TextBoxMessegeBody.Text = TextBoxMessegeBody.Text.Insert(CursorPosition, "(Add Last Name)")

@@ -830,7 +830,7 @@ Public Class FormSendSms
         Return Key
         'Retrieve the number
     End Function
-    Private Sub GlassButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
+    Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
 
         If (TextBoxMessegeBody.Text <> String.Empty) Then
             ' An empty body saves nothing, but messageID is still reset below.
