@@ -112,20 +112,20 @@ Public Class ClassSynchronize
 
             If islocal = True Then
                 Dim delcontactstr As String = String.Empty
-                Dim ndsd As New mourseds.DeletedcontactDataTable
-                ndsd = daoDeletedContact.GetData
+                Dim deletedContacts As New mourseds.DeletedcontactDataTable
+                deletedContacts = daoDeletedContact.GetData
 
                 ' Ids are joined with commas and end with "-1", so an empty list is sent as
                 ' "-1". For example, ids 5 and 9 give "5,9,-1".
-                For Each rowds As mourseds.DeletedcontactRow In ndsd.Rows
+                For Each rowds As mourseds.DeletedcontactRow In deletedContacts.Rows
                     delcontactstr &= rowds.Serverid & ","
                 Next
                 delcontactstr &= "-1"
 
                 Dim delgroupstr As String = String.Empty
-                Dim ndgr As New mourseds.DeletedGroupDataTable
-                ndgr = daoDeletedGroup.GetData
-                For Each rowgr As mourseds.DeletedGroupRow In ndgr.Rows
+                Dim deletedGroups As New mourseds.DeletedGroupDataTable
+                deletedGroups = daoDeletedGroup.GetData
+                For Each rowgr As mourseds.DeletedGroupRow In deletedGroups.Rows
                     delgroupstr &= rowgr.Serverid & ","
                 Next
                 delgroupstr &= "-1"

@@ -422,7 +422,6 @@ Public Class DBAddTables
                         nONEXSist = nONEXSist.Substring(0, 3) & "0" & nONEXSist.Substring(3)
                     End If
                 End If
-                Dim hh As String = rowcontact.ContactMobile
                 mobilecontact = rowcontact.CountryCallingCode.Trim & "-" & rowcontact.ContactMobile.Substring(rowcontact.CountryCallingCode.Trim.Length).Trim
                 ' If no country has this calling code, Item(0) throws and this server contact is
                 ' not inserted. CType to Integer also throws on a non-numeric code.

@@ -170,9 +170,9 @@ Public Class FormMessagesHistory
             ' Each row carries both ids. The local BatchId selects the pending numbers, and the
             ' ServerBatchId is what the service and UpdateStatus receive.
             BatchidTable3 = BatchidTB3.GetBatchId()
-            For Each RRR As jalnerelds.DeliveryReportForBatchidRow In BatchidTable3
+            For Each batchRow As jalnerelds.DeliveryReportForBatchidRow In BatchidTable3
                 Try
-                    DRTable = adapterDR.GetDataybatchIdNonDelivered(RRR.BatchId)
+                    DRTable = adapterDR.GetDataybatchIdNonDelivered(batchRow.BatchId)
 
                 Catch ex As Exception
                     refreshFailed = True
@@ -192,7 +192,7 @@ Public Class FormMessagesHistory
                 Try
                     ' If the call fails, dtDRStatus stays the empty table created above, so
                     ' nothing is updated for this batch.
-                    dtDRStatus = apiJalnerelWS.GetDeliveryReportWithAllStatus(RRR.ServerBatchId, numbers)
+                    dtDRStatus = apiJalnerelWS.GetDeliveryReportWithAllStatus(batchRow.ServerBatchId, numbers)
 
 
                 Catch ex As Exception
@@ -204,9 +204,9 @@ Public Class FormMessagesHistory
                         ' Column 3 is passed as the delivery date only when IsDate accepts it.
                         ' Otherwise Nothing goes in its place.
                         If (IsDate(Row.Item(3))) Then
-                            adapterDR.UpdateStatus(Row.Item(2).ToString, Convert.ToDateTime(Row.Item(3)), RRR.ServerBatchId, Row.Item(0).ToString)
+                            adapterDR.UpdateStatus(Row.Item(2).ToString, Convert.ToDateTime(Row.Item(3)), batchRow.ServerBatchId, Row.Item(0).ToString)
                         Else
-                            adapterDR.UpdateStatus(Row.Item(2).ToString, Nothing, RRR.ServerBatchId, Row.Item(0).ToString)
+                            adapterDR.UpdateStatus(Row.Item(2).ToString, Nothing, batchRow.ServerBatchId, Row.Item(0).ToString)
                         End If
                     Catch ex As Exception
                         refreshFailed = True
