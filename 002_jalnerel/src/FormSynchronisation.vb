@@ -19,9 +19,11 @@ Public Class FormSynchronisation
             If MDIJALNEREL.SetSessionLogIN = vbNullString Then
                 MessageBox.Show("You Should Log In First", "Jalnerel.com")
             ElseIf jalnerelWs.isAlive(MDIJALNEREL.SetSessionLogIN) = True Then
-                Using client As Net.WebClient = New Net.WebClient
                 Dim dateDebut As DateTime = DateTime.Now
-                Dim dataT As Byte() = client.DownloadData(jalnerelWs.Url)
+                Dim dataT As Byte()
+                Using client As Net.WebClient = New Net.WebClient
+                    dataT = client.DownloadData(jalnerelWs.Url)
+                End Using
                 Dim dateFin As DateTime = DateTime.Now
                 Dim DebitBp As Decimal
                 ' Bits divided by seconds, then by 1000, gives kbps; for example, 50,000 bytes in
@@ -59,7 +61,6 @@ Public Class FormSynchronisation
                     ' raised, or until SynchronisationEnded reports a failure.
                     synchronizeDel.BeginInvoke(b, MDIJALNEREL.SetSessionLogIN, AddressOf SynchronisationEnded, synchronizeDel)
                 End If
-                End Using
             End If
 
         Catch ex As Exception
