@@ -86,34 +86,30 @@ Public Class Formlogin
             Else
                 'loged out
 
-                MDIJALNEREL.setsenderid = Nothing
-                Buttonlogin.Text = "Connect"
-                sessionid = Nothing
-                MDIJALNEREL.SetSessionLogIN = String.Empty
-                MDIJALNEREL.GETSETUserStatus = False
-                MDIJALNEREL.SetBalance = 0
-                MDIJALNEREL.SetUser = "No user Logged In"
-                MDIJALNEREL.ChangeStatus = "OFFLINE"
-                PanelLogIn.Visible = True
+                SetLoggedOut()
             End If
 
             'conection with server problem
         Catch ex As Exception
 
             'return to the logged out state
-            MDIJALNEREL.setsenderid = Nothing
-            Buttonlogin.Text = "Connect"
-            sessionid = Nothing
-            MDIJALNEREL.SetSessionLogIN = String.Empty
-            MDIJALNEREL.GETSETUserStatus = False
-            MDIJALNEREL.SetBalance = 0
-            MDIJALNEREL.SetUser = "No user Logged In"
-            MDIJALNEREL.ChangeStatus = "OFFLINE"
-            PanelLogIn.Visible = True
+            SetLoggedOut()
 
             MessageBox.Show("The Connection with server is not available", "Jalnerel.com", MessageBoxButtons.OK)
 
         End Try
+    End Sub
+
+    Private Sub SetLoggedOut()
+        MDIJALNEREL.setsenderid = Nothing
+        Buttonlogin.Text = "Connect"
+        sessionid = Nothing
+        MDIJALNEREL.SetSessionLogIN = String.Empty
+        MDIJALNEREL.GETSETUserStatus = False
+        MDIJALNEREL.SetBalance = 0
+        MDIJALNEREL.SetUser = "No user Logged In"
+        MDIJALNEREL.ChangeStatus = "OFFLINE"
+        PanelLogIn.Visible = True
     End Sub
 
     Private Sub TextBoxPassword_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPassword.KeyDown
