@@ -73,18 +73,10 @@ Public Class FormSynchronisation
         Try
             CType(ia.AsyncState, delSyn).EndInvoke(ia)
         Catch ex As Exception
-            Me.BeginInvoke(New delSynFailed(AddressOf SynFailed), ex.Message)
+            Me.BeginInvoke(New delSynFailed(AddressOf SynchronisationOver), ex.Message)
         End Try
     End Sub
     Private Delegate Sub delSynFailed(ByVal message As String)
-    Private Sub SynFailed(ByVal message As String)
-        Me.Enabled = True
-        MDIJALNEREL.MenuStrip1.Enabled = True
-        MDIJALNEREL.ToolStrip1.Enabled = True
-        PBSynchronization.Visible = False
-        LabelSynchronAlert.Visible = False
-        MessageBox.Show(message, "Jalnerel.com")
-    End Sub
     ''' <summary>
     ''' The event can arrive on the worker thread, so the control updates are marshalled onto the UI
     ''' thread.
@@ -95,16 +87,21 @@ Public Class FormSynchronisation
 
     End Sub
 
-    ''' <summary>
-    ''' Undoes every lock set in the click handler; it must run on the UI thread.
-    ''' </summary>
     Private Sub pbVisible()
+        SynchronisationOver("Succefully Synchronized With Jalnerel Server!")
+    End Sub
+
+    ''' <summary>
+    ''' Undoes every lock set in the click handler, then shows the message; it must run on the UI
+    ''' thread.
+    ''' </summary>
+    Private Sub SynchronisationOver(ByVal message As String)
         Me.Enabled = True
         MDIJALNEREL.MenuStrip1.Enabled = True
         MDIJALNEREL.ToolStrip1.Enabled = True
         PBSynchronization.Visible = False
         LabelSynchronAlert.Visible = False
-        MessageBox.Show("Succefully Synchronized With Jalnerel Server!", "Jalnerel.com")
+        MessageBox.Show(message, "Jalnerel.com")
     End Sub
     Private Delegate Sub delPB()
     Private Delegate Sub DelDoSynch()
