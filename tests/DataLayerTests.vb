@@ -113,6 +113,9 @@ Public Class DataLayerTests
     <Fact>
     Public Sub ServerMasterWritesServerFieldsLocallyAndAppMasterTheOtherWay()
         Dim local = AddContact("Local", "961-3123456", 5)
+        ' A server mobile shorter than its calling code skips that contact alone.
+        Dim cut = AddContact("Cut", "961-3222222", 4)
+        AddServerContact(4, "Server", "96", "5", "03/15/1990")
         AddServerContact(5, "Server", "9613999999", "5", "03/15/1990")
         AddGroup("Friends", 7)
         Dim serverGroups As New jalnerel.jalnereldsTableAdapters.ServerContactGroupSyncTableAdapter
@@ -123,6 +126,7 @@ Public Class DataLayerTests
         Assert.Equal("Server", row.ContactFName)
         Assert.Equal(5, row.ContactJobTitle)
         Assert.Equal("961-3999999", row.ContactMobile)
+        Assert.Equal("Cut", One(contacts.Getbyidcontact(cut)).ContactFName)
         Assert.Equal(7, GroupServerIds()("Family"))
 
         contacts.UpdateContact("Mine", "M", "B", "01/01/1990", "T", "N", "C", "D", 1, "P", "961-3123456", "F", "E", "A", "City", "PO", 1, 0, 0, True, local)

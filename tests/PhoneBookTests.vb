@@ -217,9 +217,9 @@ Public Class PhoneBookTests
                    book.TabControl1.SelectedTab = book.TabPageContacts
                    book.ButtonImport.PerformClick()
                    book.TextBoxNewGroupAdd.Text = "First"
-                   AnswerFileDialog(book.ofdExcel, Workbook({"Lina", "Saab", "03555666"}, {"Bad", "Number", 4555666, 961}, {"Again", "Rami", "03123456"}, {"No", Nothing, 3777888}))
+                   AnswerFileDialog(book.ofdExcel, Workbook({"Lina", "Saab", "03555666"}, {"Bad", "Number", 4555666, 961}, {"Again", "Rami", "03123456"}, {"No", Nothing, 3777888}, {"Far", "Away", 5551234, 999}))
                    book.GlassButton2.PerformClick()
-                   Assert.Equal({"Error on line(s)3-", "Number already exist: 961-03123456,", "Required Informations are missing in line(s) 5 "}, Ui.Messages)
+                   Assert.Equal({"Error on line(s)3-6-", "Number already exist: 961-03123456,", "Required Informations are missing in line(s) 5 "}, Ui.Messages)
                    Assert.Equal({"961-3123456", "961-3555666"}, Cells(book.DGVAllContacts, "ContactMobileDataGridViewTextBoxColumn"))
                    ' A second import, into no group: the first one's group is not chosen again.
                    book.ButtonImport.PerformClick()

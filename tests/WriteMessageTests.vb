@@ -48,12 +48,15 @@ Public Class WriteMessageTests
         Dim book = IO.Path.Combine(dir, "numbers.xlsx")
         Dim excel As New Microsoft.Office.Interop.Excel.Application
         Dim sheet As Microsoft.Office.Interop.Excel.Worksheet = excel.Workbooks.Add().Worksheets(1)
-        sheet.Cells(1, 1) = "70222444"
-        sheet.Cells(2, 1) = "3123456"
-        sheet.Cells(2, 2) = "961"
-        sheet.Cells(3, 1) = "12"
-        sheet.Cells(4, 1) = "5551234"
-        sheet.Cells(4, 2) = "33"
+        ' Laid out like the sample: a header row, then the numbers.
+        sheet.Cells(1, 1) = "Mobile number"
+        sheet.Cells(1, 2) = "Country Code"
+        sheet.Cells(2, 1) = "70222444"
+        sheet.Cells(3, 1) = "03 123456"
+        sheet.Cells(3, 2) = "961"
+        sheet.Cells(4, 1) = "12"
+        sheet.Cells(5, 1) = "5551234"
+        sheet.Cells(5, 2) = "33"
         sheet.SaveAs(book)
         IO.File.Delete(Application.StartupPath & "\Sample.xls")
         Using gateway As New Gateway
@@ -73,7 +76,7 @@ Public Class WriteMessageTests
                        AnswerFileDialog(form.ofdExcel, book)
                        form.ButtonGetExcel.PerformClick()
                        Assert.Equal({"961-70222444", "961-3123456", "33-5551234"}, form.LBExcelNb.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
-                       Assert.Equal("Erro in line:" & Environment.NewLine & " 3", form.LabelExcelError.Text)
+                       Assert.Equal("Erro in line:" & Environment.NewLine & " 4", form.LabelExcelError.Text)
                        form.TextBoxMessegeBody.Text = New String("a"c, 161)
                        Assert.Equal("2", form.LabelMessageNB.Text)
                        form.dtptosend.Value = New Date(2030, 5, 6)

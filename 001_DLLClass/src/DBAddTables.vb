@@ -257,6 +257,7 @@ Public Class DBAddTables
     ''' <summary>
     ''' This pulls server contacts and groups into the local tables. Unlike the push, a field is
     ''' written only if its trimmed value is non-empty.
+    ''' Each contact has its own Try, so a bad row is skipped without stopping the loop.
     ''' </summary>
     Function UpdateServerMaster() As Boolean
         Try
@@ -271,84 +272,87 @@ Public Class DBAddTables
             Dim myCommand As SqliteCommand
 
             For Each rowserver As mourseds.ServerContactSyncRow In dataservcercontact.Rows
+                Try
 
-                updatemourcontacts = String.Empty
-                updatemourcontacts = " set contactfname ='" & SqlText(rowserver.ContactFname.Trim) & "'"
-                updatemourcontacts = updatemourcontacts & " ,  contactlname='" & SqlText(rowserver.ContactLName.Trim) & "'"
-
-
-                If rowserver.ContactMiddleName <> Nothing And rowserver.ContactMiddleName.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , contactmiddlename='" & SqlText(rowserver.ContactMiddleName.Trim) & "'"
-                End If
+                    updatemourcontacts = String.Empty
+                    updatemourcontacts = " set contactfname ='" & SqlText(rowserver.ContactFname.Trim) & "'"
+                    updatemourcontacts = updatemourcontacts & " ,  contactlname='" & SqlText(rowserver.ContactLName.Trim) & "'"
 
 
-                If rowserver.ContactTitle <> Nothing And rowserver.ContactTitle.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactTitle='" & SqlText(rowserver.ContactTitle.Trim) & "'"
-                End If
-
-                If rowserver.ContactNickName <> Nothing And rowserver.ContactNickName.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactNickName='" & SqlText(rowserver.ContactNickName.Trim) & "'"
-                End If
-
-                If rowserver.ContactCompany <> Nothing And rowserver.ContactCompany.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactCompany='" & SqlText(rowserver.ContactCompany.Trim) & "'"
-                End If
-
-                If rowserver.CantactDepartment <> Nothing And rowserver.CantactDepartment.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , CantactDepartment='" & SqlText(rowserver.CantactDepartment.Trim) & "'"
-                End If
-
-                If rowserver.ContactJobTitle <> Nothing And rowserver.ContactJobTitle.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactJobTitle=" & CLng(rowserver.ContactJobTitle.Trim & "")
-                End If
-
-                If rowserver.ContactPhone <> Nothing And rowserver.ContactPhone.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactPhone='" & SqlText(rowserver.ContactPhone.Trim) & "'"
-                End If
-
-                If rowserver.ContactFax <> Nothing And rowserver.ContactFax.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactFax='" & SqlText(rowserver.ContactFax.Trim) & "'"
-                End If
-
-                If rowserver.ContactEmail <> Nothing And rowserver.ContactEmail.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactEmail='" & SqlText(rowserver.ContactEmail.Trim) & "'"
-                End If
-
-                If rowserver.ContactArea <> Nothing And rowserver.ContactArea.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactArea='" & SqlText(rowserver.ContactArea.Trim) & "'"
-                End If
-
-                If rowserver.ContactCity <> Nothing And rowserver.ContactCity.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactCity='" & SqlText(rowserver.ContactCity.Trim) & "'"
-                End If
-
-                If rowserver.ContactPOBox <> Nothing And rowserver.ContactPOBox.ToString.Trim <> "" Then
-                    updatemourcontacts = updatemourcontacts & " , ContactPOBox='" & SqlText(rowserver.ContactPOBox.Trim) & "'"
-                End If
-
-                If Not rowserver.IsContactBirthdayNull Then
-                    updatemourcontacts = updatemourcontacts & " ,ContactBirthday='" & SqlText(rowserver.ContactBirthday) & "'"
-                End If
-
-                If rowserver.Linkcountry <> Nothing Then
-                    Dim mourcountry As New mirera_country
-                    ' CInt needs a numeric calling code. An unknown code makes Item(0) throw, and
-                    ' that exception ends the whole method through the outer Catch.
-                    Dim iidcontry As String = mourcountry.GetByCallingCode(CInt(rowserver.CountryCallingCode.Trim))(0).idcountry
-
-                    updatemourcontacts = updatemourcontacts & " ,linkcountry ='" & iidcontry & "'"
-                End If
+                    If rowserver.ContactMiddleName <> Nothing And rowserver.ContactMiddleName.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , contactmiddlename='" & SqlText(rowserver.ContactMiddleName.Trim) & "'"
+                    End If
 
 
-                ' This rebuilds the local "code-number" form by cutting the calling code's length
-                ' off the front of the server mobile. For example, code "971" and mobile
-                ' "971501234567" give "971-501234567". It assumes the server mobile starts with
-                ' its calling code, and a shorter mobile makes Substring throw.
-                updatemourcontacts = updatemourcontacts & " ,contactmobile='" & SqlText(rowserver.CountryCallingCode.Trim) & "-" & SqlText(rowserver.ContactMobile.Trim.Substring(rowserver.CountryCallingCode.Trim.Length)) & "'"
+                    If rowserver.ContactTitle <> Nothing And rowserver.ContactTitle.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactTitle='" & SqlText(rowserver.ContactTitle.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactNickName <> Nothing And rowserver.ContactNickName.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactNickName='" & SqlText(rowserver.ContactNickName.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactCompany <> Nothing And rowserver.ContactCompany.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactCompany='" & SqlText(rowserver.ContactCompany.Trim) & "'"
+                    End If
+
+                    If rowserver.CantactDepartment <> Nothing And rowserver.CantactDepartment.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , CantactDepartment='" & SqlText(rowserver.CantactDepartment.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactJobTitle <> Nothing And rowserver.ContactJobTitle.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactJobTitle=" & CLng(rowserver.ContactJobTitle.Trim & "")
+                    End If
+
+                    If rowserver.ContactPhone <> Nothing And rowserver.ContactPhone.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactPhone='" & SqlText(rowserver.ContactPhone.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactFax <> Nothing And rowserver.ContactFax.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactFax='" & SqlText(rowserver.ContactFax.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactEmail <> Nothing And rowserver.ContactEmail.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactEmail='" & SqlText(rowserver.ContactEmail.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactArea <> Nothing And rowserver.ContactArea.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactArea='" & SqlText(rowserver.ContactArea.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactCity <> Nothing And rowserver.ContactCity.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactCity='" & SqlText(rowserver.ContactCity.Trim) & "'"
+                    End If
+
+                    If rowserver.ContactPOBox <> Nothing And rowserver.ContactPOBox.ToString.Trim <> "" Then
+                        updatemourcontacts = updatemourcontacts & " , ContactPOBox='" & SqlText(rowserver.ContactPOBox.Trim) & "'"
+                    End If
+
+                    If Not rowserver.IsContactBirthdayNull Then
+                        updatemourcontacts = updatemourcontacts & " ,ContactBirthday='" & SqlText(rowserver.ContactBirthday) & "'"
+                    End If
+
+                    If rowserver.Linkcountry <> Nothing Then
+                        Dim mourcountry As New mirera_country
+                        ' CInt needs a numeric calling code. An unknown code makes Item(0) throw, and
+                        ' the row's Catch skips this contact alone.
+                        Dim iidcontry As String = mourcountry.GetByCallingCode(CInt(rowserver.CountryCallingCode.Trim))(0).idcountry
+
+                        updatemourcontacts = updatemourcontacts & " ,linkcountry ='" & iidcontry & "'"
+                    End If
 
 
-                myCommand = New SqliteCommand("update Mirera_contacts " & updatemourcontacts & " where serverid=" & rowserver.Servercontactid, myconMirera)
-                myCommand.ExecuteNonQuery()
+                    ' This rebuilds the local "code-number" form by cutting the calling code's length
+                    ' off the front of the server mobile. For example, code "971" and mobile
+                    ' "971501234567" give "971-501234567". It assumes the server mobile starts with
+                    ' its calling code, and a shorter mobile makes Substring throw.
+                    updatemourcontacts = updatemourcontacts & " ,contactmobile='" & SqlText(rowserver.CountryCallingCode.Trim) & "-" & SqlText(rowserver.ContactMobile.Trim.Substring(rowserver.CountryCallingCode.Trim.Length)) & "'"
+
+
+                    myCommand = New SqliteCommand("update Mirera_contacts " & updatemourcontacts & " where serverid=" & rowserver.Servercontactid, myconMirera)
+                    myCommand.ExecuteNonQuery()
+                Catch ex As Exception
+                End Try
             Next
 
             Dim datagroupserver As New mourseds.ServerContactGroupSyncDataTable

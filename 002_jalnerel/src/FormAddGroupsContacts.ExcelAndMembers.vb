@@ -47,6 +47,7 @@ Partial Public Class FormAddGroupsContacts
             Me.DGVAllContacts.DataSource = Nothing
             Me.DGVAllContacts.DataSource = ds_all_contact
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Jalnerel.com")
         End Try
     End Sub
     ''' <summary>
@@ -154,7 +155,7 @@ Partial Public Class FormAddGroupsContacts
                                                              False)
                         ' The new contact's id is taken as getMaxId right after the insert. The
                         ' contact is already saved here, so an exception in this loop leaves it
-                        ' without group links.
+                        ' without group links, and its row is listed with the rejected ones.
                         For i = 0 To (Me.ListOfGroupForExcel.Count - 1)
                             newContactGroup.insertcontactgroup(newContact.getMaxId, Me.ListOfGroupForExcel(i))
                         Next
@@ -163,6 +164,7 @@ Partial Public Class FormAddGroupsContacts
                     End If
                 End If
             Catch ex As Exception
+                errorline = errorline & y & "-"
             End Try
 
         Next y

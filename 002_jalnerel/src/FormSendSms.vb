@@ -434,10 +434,11 @@ Public Class FormSendSms
             Dim countyrcode As New Integer
             Dim z As Integer = 0
             Dim t As String
-            ' Column A holds the number and column B the country code, and v is 1-based. Blank
-            ' rows are counted across the whole sheet, not in a run, so the third blank row
-            ' anywhere stops the import.
-            For i = 1 To xlSheet.UsedRange.Rows.Count
+            ' Column A holds the number and column B the country code, and v is 1-based. Row 1
+            ' holds the sample's headers, so reading starts at row 2. Blank rows are counted
+            ' across the whole sheet, not in a run, so the third blank row anywhere stops the
+            ' import.
+            For i = 2 To xlSheet.UsedRange.Rows.Count
                 If v.GetValue(i, 1) = Nothing Then
                     z = z + 1
                     If z = 3 Then
@@ -472,9 +473,10 @@ Public Class FormSendSms
                             LabelExcelError.Text &= " " & i.ToString()
                         Else
                             Dim nd As New TreeNode
-                            ' Stored as "code-number", the same form as LBAdditionalNB entries, so
-                            ' duplicate numbers can be matched across both lists.
-                            nd.Text = CStr(countyrcode) & "-" & v.GetValue(i, 1)
+                            ' Stored as "code-number" with the number as NumberIsValid cleaned it,
+                            ' the same form as LBAdditionalNB entries, so duplicate numbers can be
+                            ' matched across both lists.
+                            nd.Text = CStr(countyrcode) & "-" & t
                             LBExcelNb.Nodes.Add(nd)
 
                         End If
